@@ -405,14 +405,14 @@ Partial Public Class frm_Main
   ''' </summary>
   Private Sub Button1_Click_3(sender As System.Object, e As System.EventArgs) Handles btn_help.Click
     ' The file is opened through its shell association, normally the default browser. archive_path
-    ' is expected without a trailing backslash. If the file cannot be opened, Process.Start
+    ' is expected without a trailing slash. If the file cannot be opened, Process.Start
     ' throws, and nothing here catches it.
-    Process.Start(archive_path & "\help.html")
+    Process.Start("explorer.exe", archive_path & "/help.html")
   End Sub
 
   Private Sub lbl_deck_link_Click(sender As System.Object, e As System.EventArgs) Handles lbl_deck_link.Click
     ' deck_url is handed to the shell as is, so the default browser opens it. If the shell cannot
     ' open it, the exception reaches this click handler uncaught.
-    Process.Start(deck_url)
+    Process.Start("explorer.exe", deck_url)
   End Sub
 End Class

@@ -1037,7 +1037,7 @@ Partial Public Class frm_Main
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         '
         Dim test_value As String = InputBox("Enter value")
-        write_sg_inistring(data_path & "\" & "demo_user.tsg", "{test}", test_value)
+        write_sg_inistring(data_path & "/" & "demo_user.tsg", "{test}", test_value)
         '
     End Sub
 

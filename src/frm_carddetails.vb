@@ -595,7 +595,7 @@ Public Class frm_carddetails
     Private Sub txt_user_note_LostFocus(sender As Object, e As System.EventArgs) Handles txt_user_note.LostFocus
 
         ' write change to file  - overwrites
-        write_sg_inistring(user_path & "\user.tsu", "{" & txt_cardnum.Text & "}", txt_user_note.Text & vbCr & vbLf)
+        write_sg_inistring(user_path & "/user.tsu", "{" & txt_cardnum.Text & "}", txt_user_note.Text & vbCr & vbLf)
 
         ' The reload runs after the write, so it picks up the note just stored.
         load_user_card_interpretations()

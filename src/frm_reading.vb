@@ -633,7 +633,7 @@ Public Class frm_reading
 
             ' Process.Start hands the text to the shell, which opens it with its default handler.
             ' Any exception, such as an unknown target, is ignored by the empty Catch.
-            System.Diagnostics.Process.Start(frm_spread_designer.txt_link1_url.Text)
+            System.Diagnostics.Process.Start("explorer.exe", frm_spread_designer.txt_link1_url.Text)
 
         Catch
 
@@ -646,7 +646,7 @@ Public Class frm_reading
         Try
             ' Same four-character minimum and ignored exceptions as lbl_link_1.
             If Len(frm_spread_designer.txt_link2_url.Text) < 4 Then Exit Sub
-            System.Diagnostics.Process.Start(frm_spread_designer.txt_link2_url.Text)
+            System.Diagnostics.Process.Start("explorer.exe", frm_spread_designer.txt_link2_url.Text)
         Catch
         End Try
 

@@ -6,7 +6,7 @@ Public Class frm_saved_readings
 
         ' Opens the page with the default handler for .html files, so the selected item's text
         ' must be the file name without its extension.
-        Process.Start(saved_readings_path & "\" & list_saved_spreads.Text & ".html")
+        Process.Start("explorer.exe", saved_readings_path & "/" & list_saved_spreads.Text & ".html")
 
     End Sub
 
@@ -38,7 +38,7 @@ Public Class frm_saved_readings
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles btn_open_folder.Click
 
-        System.Diagnostics.Process.Start("explorer.exe", saved_readings_path & "\")
+        System.Diagnostics.Process.Start("explorer.exe", saved_readings_path & "/")
 
     End Sub
 

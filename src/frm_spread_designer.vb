@@ -91,7 +91,7 @@ Partial Public Class frm_spread_designer
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Load_sg_inifile(spreads_path + "\" + frm_Main.combo_select_spread.Text + ".tss")
+        Load_sg_inifile(spreads_path + "/" + frm_Main.combo_select_spread.Text + ".tss")
         spread_description_string = read_sg_inistring("{spread_description}")
     End Sub
 

@@ -18,6 +18,13 @@ Module mdl_controls
     Public Const sg_security_locked As Integer = 8
 
     ''' <summary>
+    ''' Names the state that frm_Main's Select cards button passes to set_controls: picking.
+    ''' </summary>
+    Public Enum ControlType
+        user_control = sg_reading_mode_picking
+    End Enum
+
+    ''' <summary>
     ''' Each case sets its own controls, and anything a case leaves out keeps its previous state. A
     ''' value with no case, such as sg_reading_mode_on, only updates sg_reading_mode and pumps
     ''' messages.

@@ -39,9 +39,9 @@ Module mdl_definitions
     Public Sub load_definitions()
 
         ' read_sg_inistring takes only a key, so the file has to be loaded here before any of the
-        ' reads below. The backslash is added here, so data_path is used without a trailing
+        ' reads below. The slash is added here, so data_path is used without a trailing
         ' separator. deck_path in load_card_array is used the opposite way.
-        Load_sg_inifile(data_path & "\definitions.tsg")
+        Load_sg_inifile(data_path & "/definitions.tsg")
         ' The keys include their braces and must match definitions.tsg exactly. Renaming a key on
         ' one side only leaves the field with whatever read_sg_inistring returns for a key it
         ' cannot find.

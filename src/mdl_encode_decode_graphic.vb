@@ -17,10 +17,10 @@ Module mdl_encode_decode_graphic
             End If
 
             Dim rtn_str As String = ""
-            rtn_str &= decodeBinaryData(planets_path & "\mercury.jpg", 1000, 3)
-            rtn_str &= decodeBinaryData(planets_path & "\venus.jpg", 1000, 3)
-            rtn_str &= decodeBinaryData(planets_path & "\mars.jpg", 1000, 3)
-            rtn_str &= decodeBinaryData(planets_path & "\jupiter.jpg", 1000, 2)
+            rtn_str &= decodeBinaryData(planets_path & "/mercury.jpg", 1000, 3)
+            rtn_str &= decodeBinaryData(planets_path & "/venus.jpg", 1000, 3)
+            rtn_str &= decodeBinaryData(planets_path & "/mars.jpg", 1000, 3)
+            rtn_str &= decodeBinaryData(planets_path & "/jupiter.jpg", 1000, 2)
             Return rtn_str
         Catch ex As Exception
             MsgBox("function recover embedded license code error :" & vbNewLine & ex.ToString)
@@ -41,12 +41,12 @@ Module mdl_encode_decode_graphic
             End If
 
             Dim rtn_str As String = ""
-            rtn_str &= decodeBinaryData(planets_path & "\mercury.jpg", 1100, 2)
+            rtn_str &= decodeBinaryData(planets_path & "/mercury.jpg", 1100, 2)
             rtn_str &= "/"
-            rtn_str &= decodeBinaryData(planets_path & "\venus.jpg", 1100, 2)
+            rtn_str &= decodeBinaryData(planets_path & "/venus.jpg", 1100, 2)
             rtn_str &= "/"
-            rtn_str &= decodeBinaryData(planets_path & "\mars.jpg", 1100, 2)
-            rtn_str &= decodeBinaryData(planets_path & "\jupiter.jpg", 1100, 2)
+            rtn_str &= decodeBinaryData(planets_path & "/mars.jpg", 1100, 2)
+            rtn_str &= decodeBinaryData(planets_path & "/jupiter.jpg", 1100, 2)
             Return rtn_str
         Catch ex As Exception
             MsgBox("function recover embedded installed date error :" & vbNewLine & ex.ToString)
@@ -63,10 +63,10 @@ Module mdl_encode_decode_graphic
 
             ' license_str needs at least 11 characters. A shorter string throws partway, after the
             ' earlier images have already been rewritten.
-            encodeBinaryData(planets_path & "\mercury.jpg", 1000, license_str.Substring(0, 3))
-            encodeBinaryData(planets_path & "\venus.jpg", 1000, license_str.Substring(3, 3))
-            encodeBinaryData(planets_path & "\mars.jpg", 1000, license_str.Substring(6, 3))
-            encodeBinaryData(planets_path & "\jupiter.jpg", 1000, license_str.Substring(9, 2))
+            encodeBinaryData(planets_path & "/mercury.jpg", 1000, license_str.Substring(0, 3))
+            encodeBinaryData(planets_path & "/venus.jpg", 1000, license_str.Substring(3, 3))
+            encodeBinaryData(planets_path & "/mars.jpg", 1000, license_str.Substring(6, 3))
+            encodeBinaryData(planets_path & "/jupiter.jpg", 1000, license_str.Substring(9, 2))
         Catch ex As Exception
             MsgBox("function embedd license code error :" & vbNewLine & ex.ToString)
 
@@ -82,10 +82,10 @@ Module mdl_encode_decode_graphic
 
             ' insDate needs at least 10 characters. Positions 2 and 5 are skipped as separators,
             ' and 6 to 9 are split across mars and jupiter.
-            encodeBinaryData(planets_path & "\mercury.jpg", 1100, insDate.Substring(0, 2))
-            encodeBinaryData(planets_path & "\venus.jpg", 1100, insDate.Substring(3, 2))
-            encodeBinaryData(planets_path & "\mars.jpg", 1100, insDate.Substring(6, 2))
-            encodeBinaryData(planets_path & "\jupiter.jpg", 1100, insDate.Substring(8, 2))
+            encodeBinaryData(planets_path & "/mercury.jpg", 1100, insDate.Substring(0, 2))
+            encodeBinaryData(planets_path & "/venus.jpg", 1100, insDate.Substring(3, 2))
+            encodeBinaryData(planets_path & "/mars.jpg", 1100, insDate.Substring(6, 2))
+            encodeBinaryData(planets_path & "/jupiter.jpg", 1100, insDate.Substring(8, 2))
         Catch ex As Exception
             MsgBox("function embedd installed date error :" & vbNewLine & ex.ToString)
 
@@ -168,26 +168,26 @@ Module mdl_encode_decode_graphic
     ''' The images are checked in a fixed order, and only the first missing one is reported.
     ''' </summary>
     Public Function license_check_planet_images_exist() As Boolean
-        If Not File.Exists(planets_path & "\mercury.jpg") Then
-            MsgBox("Missing image mercury.jpg from location :" & vbNewLine & planets_path & "\mercury.jpg" &
+        If Not File.Exists(planets_path & "/mercury.jpg") Then
+            MsgBox("Missing image mercury.jpg from location :" & vbNewLine & planets_path & "/mercury.jpg" &
                    vbNewLine & vbNewLine &
                    "the software will exit, please replace the file", MsgBoxStyle.Critical, "Missing file")
             Return False
         End If
-        If Not File.Exists(planets_path & "\venus.jpg") Then
-            MsgBox("Missing image venus.jpg from location :" & vbNewLine & planets_path & "\venus.jpg" &
+        If Not File.Exists(planets_path & "/venus.jpg") Then
+            MsgBox("Missing image venus.jpg from location :" & vbNewLine & planets_path & "/venus.jpg" &
                    vbNewLine & vbNewLine &
                    "the software will exit, please replace the file", MsgBoxStyle.Critical, "Missing file")
             Return False
         End If
-        If Not File.Exists(planets_path & "\mars.jpg") Then
-            MsgBox("Missing image mars.jpg from location :" & vbNewLine & planets_path & "\mars.jpg" &
+        If Not File.Exists(planets_path & "/mars.jpg") Then
+            MsgBox("Missing image mars.jpg from location :" & vbNewLine & planets_path & "/mars.jpg" &
                    vbNewLine & vbNewLine &
                    "the software will exit, please replace the file", MsgBoxStyle.Critical, "Missing file")
             Return False
         End If
-        If Not File.Exists(planets_path & "\jupiter.jpg") Then
-            MsgBox("Missing image jupiter.jpg from location :" & vbNewLine & planets_path & "\jupiter.jpg" &
+        If Not File.Exists(planets_path & "/jupiter.jpg") Then
+            MsgBox("Missing image jupiter.jpg from location :" & vbNewLine & planets_path & "/jupiter.jpg" &
                    vbNewLine & vbNewLine &
                    "the software will exit, please replace the file", MsgBoxStyle.Critical, "Missing file")
             Return False

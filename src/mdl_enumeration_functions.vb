@@ -21,7 +21,7 @@ Module mdl_enumeration_functions
     Sub enumerate_spreads()
         spread_enum_in_progress = True
         frm_Main.combo_select_spread.Items.Clear()
-        Dim dir = New DirectoryInfo(spreads_path & "\")
+        Dim dir = New DirectoryInfo(spreads_path & "/")
         Dim all_files = dir.GetFiles
 
         For Each file In all_files
@@ -48,7 +48,7 @@ Module mdl_enumeration_functions
     Sub enumerate_interpretations()
         interpretation_enum_in_progress = True
         frm_Main.combo_select_interpretation.Items.Clear()
-        Dim dir = New DirectoryInfo(interpretations_path & "\")
+        Dim dir = New DirectoryInfo(interpretations_path & "/")
         ' Only .tsi files are listed, and the four-character trim removes exactly ".tsi".
         Dim all_files = dir.GetFiles("*.tsi")
 
@@ -114,7 +114,7 @@ Module mdl_enumeration_functions
     Sub enumerate_skins()
         skin_enum_in_progress = True
         frm_Main.combo_select_skin.Items.Clear()
-        Dim dir = New DirectoryInfo(skins_path & "\")
+        Dim dir = New DirectoryInfo(skins_path & "/")
         Dim all_files = dir.GetFiles
 
         For Each file In all_files
@@ -143,8 +143,17 @@ Module mdl_enumeration_functions
     ''' Each call opens program.tsg in the data folder and writes a single entry.
     ''' </summary>
     Sub save_user_setting(ByVal sg_section As String, ByVal sg_entry As String, ByVal sg_value As String)
-        Dim sg_ini As New IniFile(data_path & "\program.tsg")
+        Dim sg_ini As New IniFile(data_path & "/program.tsg")
         sg_ini.WriteString(sg_section, sg_entry, sg_value)
         sg_ini = Nothing
     End Sub
+
+    ''' <summary>
+    ''' Reads one entry of program.tsg in the data folder; a missing file or entry gives sg_default.
+    ''' </summary>
+    Function get_user_setting(ByVal sg_section As String, ByVal sg_entry As String, ByVal sg_default As String) As String
+        Dim sg_ini As New IniFile(data_path & "/program.tsg")
+        get_user_setting = sg_ini.GetString(sg_section, sg_entry, sg_default)
+        sg_ini = Nothing
+    End Function
 End Module

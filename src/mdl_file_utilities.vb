@@ -9,6 +9,21 @@ Module mdl_file_utilities
     End Function
 
     ''' <summary>
+    ''' Loads a whole "{key}value" file into str_ini_data, where read_sg_inistring and
+    ''' write_sg_inistring find its entries.
+    ''' </summary>
+    Sub Load_sg_inifile(ByVal str_filename As String)
+        str_ini_data = Load_textfile(str_filename)
+    End Sub
+
+    ''' <summary>
+    ''' Writes str_ini_data back over the file, in the encoding Load_textfile reads it with.
+    ''' </summary>
+    Sub save_sg_inifile(ByVal str_filename As String)
+        File.WriteAllText(str_filename, str_ini_data, System.Text.Encoding.Default)
+    End Sub
+
+    ''' <summary>
     ''' This is a recursive copy that reports progress on the splash form. Clearing install_active
     ''' cancels it. files_copied accumulates across all levels and is never reset here.
     ''' </summary>

@@ -235,7 +235,7 @@ skip_html2:
         ' reading_array is used from index 1. Each entry picks a card in pack_array, and
         ' sg_reversed chooses which of its two image files is shown. deck_path is joined to the
         ' file name with no separator added, unlike image_path and saved_readings_path, which get
-        ' a backslash in this module.
+        ' a slash in this module.
         If pack_array(reading_array(1)).sg_reversed = True Then
             div_card1 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox1.Top) & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox1.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
@@ -411,82 +411,82 @@ skip_html3:
         ' gap is always exactly one percent.
         div_card_shadow1 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox1.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox1.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow1 = div_card_shadow1 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow1 = div_card_shadow1 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
          " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow1 = div_card_shadow1 & "</div>"
         If spread_num_cards = 1 Then GoTo skip_html4
         div_card_shadow2 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox2.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox2.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow2 = div_card_shadow2 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow2 = div_card_shadow2 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow2 = div_card_shadow2 & "</div>"
         If spread_num_cards = 2 Then GoTo skip_html4
         div_card_shadow3 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox3.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox3.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow3 = div_card_shadow3 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow3 = div_card_shadow3 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow3 = div_card_shadow3 & "</div>"
 
         If spread_num_cards = 3 Then GoTo skip_html4
         div_card_shadow4 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox4.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox4.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow4 = div_card_shadow4 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow4 = div_card_shadow4 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow4 = div_card_shadow4 & "</div>"
 
         If spread_num_cards = 4 Then GoTo skip_html4
         div_card_shadow5 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox5.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox5.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow5 = div_card_shadow5 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow5 = div_card_shadow5 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow5 = div_card_shadow5 & "</div>"
 
         If spread_num_cards = 5 Then GoTo skip_html4
         div_card_shadow6 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox6.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox6.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow6 = div_card_shadow6 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow6 = div_card_shadow6 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow6 = div_card_shadow6 & "</div>"
 
         If spread_num_cards = 6 Then GoTo skip_html4
         div_card_shadow7 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox7.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox7.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow7 = div_card_shadow7 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow7 = div_card_shadow7 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow7 = div_card_shadow7 & "</div>"
 
         If spread_num_cards = 7 Then GoTo skip_html4
         div_card_shadow8 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox8.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox8.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow8 = div_card_shadow8 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow8 = div_card_shadow8 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow8 = div_card_shadow8 & "</div>"
 
         If spread_num_cards = 8 Then GoTo skip_html4
         div_card_shadow9 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox9.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox9.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow9 = div_card_shadow9 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow9 = div_card_shadow9 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow9 = div_card_shadow9 & "</div>"
 
         If spread_num_cards = 9 Then GoTo skip_html4
         div_card_shadow10 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox10.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox10.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow10 = div_card_shadow10 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow10 = div_card_shadow10 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow10 = div_card_shadow10 & "</div>"
 
         If spread_num_cards = 10 Then GoTo skip_html4
         div_card_shadow11 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox11.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox11.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow11 = div_card_shadow11 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow11 = div_card_shadow11 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
       " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow11 = div_card_shadow11 & "</div>"
 
         If spread_num_cards = 11 Then GoTo skip_html4
         div_card_shadow12 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox12.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox12.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow12 = div_card_shadow12 & "<img src=" & Chr(34) & "file:///" & image_path & "\card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
+        div_card_shadow12 = div_card_shadow12 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
         div_card_shadow12 = div_card_shadow12 & "</div>"
 
@@ -661,7 +661,7 @@ skip_html5:
         ' Header pieces use fixed pixel positions, independent of the form. The logo is drawn at
         ' 250 × 80 whatever the image's own size.
         HTML_str = HTML_str & "<div style=" & Chr(34) & "top: 20px ; left: 20PX ; width: 250; height: 80px ; position: absolute ; z-index: 1; visibility: show" & Chr(34) & ">" & vbNewLine
-        HTML_str = HTML_str & "<img src=" & Chr(34) & "file:///" & image_path & "\tarotsg_logo.gif" & Chr(34) & " width=" & Chr(34) & "250" & Chr(34) & " height=" & Chr(34) & "80" & Chr(34) & ">" & vbNewLine
+        HTML_str = HTML_str & "<img src=" & Chr(34) & "file:///" & image_path & "/tarotsg_logo.gif" & Chr(34) & " width=" & Chr(34) & "250" & Chr(34) & " height=" & Chr(34) & "80" & Chr(34) & ">" & vbNewLine
         HTML_str = HTML_str & "</div>" & vbNewLine
         HTML_str = HTML_str & "" & vbNewLine
         HTML_str = HTML_str & "<!-- reading title -->" & vbNewLine
@@ -788,12 +788,12 @@ skip_html7:
         Try
             ' The file is written before it is opened, and the saved list is refreshed afterwards
             ' so that it includes the new file. HTML_save_filename must already hold the name; it
-            ' is joined to saved_readings_path with a backslash. A failure in any of the three
+            ' is joined to saved_readings_path with a slash. A failure in any of the three
             ' calls goes to a message box, and the calls after it are skipped.
-            save_reading(saved_readings_path & "\" & HTML_save_filename, HTML_str)
-            ' Process.Start with a file path opens the page in whichever program Windows
+            save_reading(saved_readings_path & "/" & HTML_save_filename, HTML_str)
+            ' explorer.exe opens the page in whichever program Windows
             ' associates with its extension.
-            Process.Start(saved_readings_path & "\" & HTML_save_filename)
+            Process.Start("explorer.exe", saved_readings_path & "/" & HTML_save_filename)
             enumerate_saved_readings()
         Catch ex As System.Exception
             MsgBox(ex.Message)

@@ -8,7 +8,7 @@ Module mdl_image_control
     ''' <summary>
     ''' pack_array must hold at least 78 entries. Index n goes to PictureBox(n+1), so entry 0 shows
     ''' in PictureBox1 and entry 77 in PictureBox78. deck_path is joined to each file name with no
-    ''' separator added, so deck_path has to end with a backslash. Image.FromFile throws if a file
+    ''' separator added, so deck_path has to end with a slash. Image.FromFile throws if a file
     ''' is missing or is not a readable image. Nothing here catches that, so one bad file stops the
     ''' run at that box, and the boxes after it keep whatever they showed before. Image.FromFile
     ''' also keeps each file locked while its image is in use, so the deck's image files cannot be

@@ -45,26 +45,26 @@ Module mdl_init
         desktop_path = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
 
         ' SET ALL THE REQUIRED PATHS
-        APP_path = Application.StartupPath + "\"
+        APP_path = Application.StartupPath + "/"
         ' Every data folder below is built from this fixed root. None of them ends with a
-        ' backslash, unlike APP_path, so callers must add one before a file name.
-        PUBLIC_files_path = "C:\users\public\Tarot-DORVILIN"
-        image_path = PUBLIC_files_path + "\images"
-        elements_path = image_path + "\elements"
-        planets_path = image_path + "\planets"
-        signs_path = image_path + "\signs"
+        ' slash, unlike APP_path, so callers must add one before a file name.
+        PUBLIC_files_path = "C:/users/public/Tarot-DORVILIN"
+        image_path = PUBLIC_files_path + "/images"
+        elements_path = image_path + "/elements"
+        planets_path = image_path + "/planets"
+        signs_path = image_path + "/signs"
 
-        skins_path = PUBLIC_files_path + "\skins"
-        skin_backgrounds_path = PUBLIC_files_path + "\skins\images"
+        skins_path = PUBLIC_files_path + "/skins"
+        skin_backgrounds_path = PUBLIC_files_path + "/skins/images"
 
-        data_path = PUBLIC_files_path + "\data"
-        deck_root_path = PUBLIC_files_path + "\decks"
+        data_path = PUBLIC_files_path + "/data"
+        deck_root_path = PUBLIC_files_path + "/decks"
 
-        spreads_path = PUBLIC_files_path + "\spreads"
-        interpretations_path = PUBLIC_files_path + "\interpretations"
-        saved_readings_path = PUBLIC_files_path + "\saved_readings"
-        user_path = PUBLIC_files_path + "\user"
-        archive_path = PUBLIC_files_path + "\archive"
+        spreads_path = PUBLIC_files_path + "/spreads"
+        interpretations_path = PUBLIC_files_path + "/interpretations"
+        saved_readings_path = PUBLIC_files_path + "/saved_readings"
+        user_path = PUBLIC_files_path + "/user"
+        archive_path = PUBLIC_files_path + "/archive"
 
         ' SET INITIAL READING POINTER TO ZERO
         reading_array_ptr = 0

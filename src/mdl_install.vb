@@ -17,53 +17,53 @@ Module mdl_install
         frm_splash.list_msg.Items.Add("Checking folders...") : frm_splash.list_msg.Items.Add(" ") : Application.DoEvents()
 
         ' Only the parent folder is created here.
-        If System.IO.Directory.Exists("c:\users\public\Tarot-DORVILIN") = False Then
-            System.IO.Directory.CreateDirectory("c:\users\public\Tarot-DORVILIN")
+        If System.IO.Directory.Exists("C:/users/public/Tarot-DORVILIN") = False Then
+            System.IO.Directory.CreateDirectory("C:/users/public/Tarot-DORVILIN")
             frm_splash.list_msg.Items.Add("creating...c:\users\public\Tarot-DORVILIN") : frm_splash.list_msg.Items.Add(" ") : Application.DoEvents()
         End If
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\data")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\data", "c:\users\public\Tarot-DORVILIN\data", False)
+        CopyDirectory(Application.StartupPath & "/data", "C:/users/public/Tarot-DORVILIN/data", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\images")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\images", "c:\users\public\Tarot-DORVILIN\images", False)
+        CopyDirectory(Application.StartupPath & "/images", "C:/users/public/Tarot-DORVILIN/images", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\decks")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\decks", "c:\users\public\Tarot-DORVILIN\decks", False)
+        CopyDirectory(Application.StartupPath & "/decks", "C:/users/public/Tarot-DORVILIN/decks", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\interpretations")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\interpretations", "c:\users\public\Tarot-DORVILIN\interpretations", False)
+        CopyDirectory(Application.StartupPath & "/interpretations", "C:/users/public/Tarot-DORVILIN/interpretations", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\skins")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\skins", "c:\users\public\Tarot-DORVILIN\skins", False)
+        CopyDirectory(Application.StartupPath & "/skins", "C:/users/public/Tarot-DORVILIN/skins", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\spreads")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\spreads", "c:\users\public\Tarot-DORVILIN\spreads", False)
+        CopyDirectory(Application.StartupPath & "/spreads", "C:/users/public/Tarot-DORVILIN/spreads", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\saved_readings")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\saved_readings", "c:\users\public\Tarot-DORVILIN\saved_readings", False)
+        CopyDirectory(Application.StartupPath & "/saved_readings", "C:/users/public/Tarot-DORVILIN/saved_readings", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\user")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\user", "c:\users\public\Tarot-DORVILIN\user", False)
+        CopyDirectory(Application.StartupPath & "/user", "C:/users/public/Tarot-DORVILIN/user", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add("  \Tarot-DORVILIN\archive")
         Application.DoEvents()
-        CopyDirectory(Application.StartupPath & "\archive", "c:\users\public\Tarot-DORVILIN\archive", False)
+        CopyDirectory(Application.StartupPath & "/archive", "C:/users/public/Tarot-DORVILIN/archive", False)
         Application.DoEvents()
 
         frm_splash.list_msg.Items.Add(" ")

@@ -11,8 +11,8 @@ Module mdl_interpretations
         Dim inicnt As Integer = 0
         Dim ini_item As String = ""
         ' The file name is the selected combo text plus ".tsi", e.g. "Classic" opens
-        ' interpretations_path\Classic.tsi.
-        Load_sg_inifile(interpretations_path & "\" & frm_Main.combo_select_interpretation.Text & ".tsi")
+        ' interpretations_path/Classic.tsi.
+        Load_sg_inifile(interpretations_path & "/" & frm_Main.combo_select_interpretation.Text & ".tsi")
         For inicnt = 0 To 77
             ini_item = "{" & CStr(inicnt) & "}"
             interpretation_array_upright(inicnt) = read_sg_inistring(ini_item) : Next
@@ -27,7 +27,7 @@ Module mdl_interpretations
         'Incorporate user notes regarding interpretation - read into array during LOAD to display during reading if there is a note
         Dim inicnt As Integer = 0
         Dim ini_item As String = ""
-        Load_sg_inifile(user_path & "\user.tsu")
+        Load_sg_inifile(user_path & "/user.tsu")
         For inicnt = 0 To 77
             ini_item = "{" & CStr(inicnt) & "}"
             interpretation_array_usernotes(inicnt) = read_sg_inistring(ini_item) : Next

@@ -14,6 +14,15 @@ Module mdl_reading
     Public reading_array_ptr As Integer 'pts to next available slot
 
     ''' <summary>
+    ''' Restores the reversed-cards choice that frm_reading_options saves, to the flag and its check
+    ''' box. With nothing saved yet, reversed cards stay off.
+    ''' </summary>
+    Public Sub load_reading_settings()
+        use_reversed = (get_user_setting("settings", "use_reversed", "false") = "true")
+        frm_reading_options.check_use_reversed.Checked = use_reversed
+    End Sub
+
+    ''' <summary>
     ''' Records the card at shuffle slot SrcInt as the next pick. It shows that card's face on
     ''' frm_reading and hides that slot in the deck on frm_Main.
     ''' </summary>
@@ -34,7 +43,7 @@ Module mdl_reading
                 ' already be set for this card before this call.
                 If pack_array(card_num).sg_reversed = True Then
                     ' deck_path and the file name are joined with no separator, so one of them
-                    ' must supply the backslash. Image.FromFile keeps the image file open for as
+                    ' must supply the slash. Image.FromFile keeps the image file open for as
                     ' long as the Image object lives.
                     frm_reading.PictureBox1.Image = System.Drawing.Image.FromFile(deck_path & pack_array(card_num).sg_reversed_imagefile)
                 Else

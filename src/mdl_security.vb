@@ -266,7 +266,7 @@ Module mdl_security
 
     Sub write_security_data()
         Dim thisKeySeg As IniFile
-        thisKeySeg = New IniFile(data_path & "\program.tsg")
+        thisKeySeg = New IniFile(data_path & "/program.tsg")
         thisKeySeg.WriteString("installation", "data1", security_data1)
         thisKeySeg.WriteString("installation", "data2", security_data2)
         thisKeySeg.WriteString("installation", "data3", security_data3)

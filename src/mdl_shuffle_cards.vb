@@ -18,7 +18,7 @@ Module mdl_shuffle_cards
             pack_array(i).sg_reversed = False
         Next
 
-        For i = 1 To 77
+        For i = 0 To 77
             empty_slot = get_next_empty_slot()
             shuffle_slot_array(empty_slot).card_number = i
             shuffle_slot_array(empty_slot).position_filled = True
@@ -36,7 +36,7 @@ Module mdl_shuffle_cards
     Function get_next_empty_slot() As Integer
         Dim thisRnd As New Random(Now.Millisecond)
         Dim tempVal As Integer
-again:  tempVal = thisRnd.Next(0, 77)
+again:  tempVal = thisRnd.Next(0, 78)
         If shuffle_slot_array(tempVal).position_filled = True Then
             GoTo again
         End If

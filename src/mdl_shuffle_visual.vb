@@ -26,6 +26,13 @@ Module mdl_shuffle_visual
     End Sub
 
 
+    ''' <summary>
+    ''' Makes selected_object frm_Main's PictureBox obj_num (1 to 78).
+    ''' </summary>
+    Sub select_object(ByVal obj_num As Integer)
+        selected_object = frm_Main.Controls("PictureBox" & obj_num)
+    End Sub
+
     Sub shuffle_sup_timer_proc()
         '-----------each card flies in and when it arrives it is marked as done------
         '-----------array controls this-----------------------------------------------------

@@ -32,18 +32,18 @@ Module mdl_skins
     Public Sub load_skin(skin_filename As String)
         Dim thisSkin As IniFile
 
-        If Not System.IO.File.Exists(skins_path & "\" & skin_filename) Then
+        If Not System.IO.File.Exists(skins_path & "/" & skin_filename) Then
             '--could not find the skin file------
             skin_filename = "default.skin"        'file not found pickup the default file
         End If
 
         current_skin_fn = skin_filename
 
-        thisSkin = New IniFile(skins_path & "\" & skin_filename)
+        thisSkin = New IniFile(skins_path & "/" & skin_filename)
         skin_background = thisSkin.GetString("graphics", "background", "default_background.jpg")
         spread_background = thisSkin.GetString("graphics", "spread_background", "default_background.jpg")
-        If Not System.IO.File.Exists(skin_backgrounds_path & "\" & skin_background) Then skin_background = "default_background.jpg"
-        If Not System.IO.File.Exists(skin_backgrounds_path & "\" & spread_background) Then spread_background = "default_background.jpg"
+        If Not System.IO.File.Exists(skin_backgrounds_path & "/" & skin_background) Then skin_background = "default_background.jpg"
+        If Not System.IO.File.Exists(skin_backgrounds_path & "/" & spread_background) Then spread_background = "default_background.jpg"
 
         skin_text_color.r = thisSkin.GetInteger("text", "red", 100)
         skin_text_color.g = thisSkin.GetInteger("text", "green", 100)
@@ -68,14 +68,14 @@ Module mdl_skins
         frm_skin_designer.txt_color_test.ForeColor = Color.FromArgb(skin_text_color.r, skin_text_color.g, skin_text_color.b)
         frm_skin_designer.txt_shadow_text.BackColor = Color.FromArgb(skin_shadow_color.r, skin_shadow_color.g, skin_shadow_color.b)
 
-        frm_Main.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_carddetails.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_reading.obj_panel.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & spread_background)
-        frm_skin_designer.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_saved_readings.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_short_card_details.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_reading_options.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
-        frm_skin_preview.BackgroundImage = Image.FromFile(skin_backgrounds_path & "\" & skin_background)
+        frm_Main.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_carddetails.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_reading.obj_panel.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & spread_background)
+        frm_skin_designer.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_saved_readings.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_short_card_details.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_reading_options.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
+        frm_skin_preview.BackgroundImage = Image.FromFile(skin_backgrounds_path & "/" & skin_background)
         set_shadow_color()
         set_text_color()
 
@@ -83,7 +83,7 @@ Module mdl_skins
     End Sub
     Public Sub save_skin(skin_filename As String)
         Dim thisSkin As IniFile
-        thisSkin = New IniFile(skins_path & "\" & skin_filename)
+        thisSkin = New IniFile(skins_path & "/" & skin_filename)
         thisSkin.WriteInteger("text", "red", skin_text_color.r)
         thisSkin.WriteInteger("text", "green", skin_text_color.g)
         thisSkin.WriteInteger("text", "blue", skin_text_color.b)

@@ -81,7 +81,7 @@ Module mdl_tarot_main
         frm_carddetails.Show()
         Dim imglocation As String
 
-        ' deck_path already ends with a backslash, so sg_imagefile is appended with no separator.
+        ' deck_path already ends with a slash, so sg_imagefile is appended with no separator.
         imglocation = deck_path & pack_array(cardNum).sg_imagefile
 
         ' Image.FromFile throws if the file is missing or is not a valid image, and the file stays
@@ -103,20 +103,20 @@ Module mdl_tarot_main
         Select Case pack_array(cardNum).sg_element
 
             Case "Fire"
-                ' elements_path has no trailing backslash, so each file name here starts with one.
-                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "\fire.jpg")
+                ' elements_path has no trailing slash, so each file name here starts with one.
+                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "/fire.jpg")
                 frm_carddetails.txt_element.Text = tsg_definitions.sg_fire
 
             Case "Air"
-                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "\air.jpg")
+                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "/air.jpg")
                 frm_carddetails.txt_element.Text = tsg_definitions.sg_air
 
             Case "Water"
-                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "\water.jpg")
+                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "/water.jpg")
                 frm_carddetails.txt_element.Text = tsg_definitions.sg_water
 
             Case "Earth"
-                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "\earth.jpg")
+                frm_carddetails.PictureBox_element.Image = Drawing.Image.FromFile(elements_path & "/earth.jpg")
                 frm_carddetails.txt_element.Text = tsg_definitions.sg_earth
 
             Case Else
@@ -132,67 +132,67 @@ Module mdl_tarot_main
         Select Case pack_array(cardNum).sg_astrosign
 
             Case "Aquarius"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\aquarius.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/aquarius.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_aquarius
 
             Case "Aries"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\aries.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/aries.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_aries
 
             Case "Libra"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\libra.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/libra.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_libra
 
             Case "Virgo"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\virgo.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/virgo.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_virgo
 
             Case "Cancer"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\cancer.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/cancer.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_cancer
 
             Case "Leo"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\leo.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/leo.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_leo
 
             Case "Taurus"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\taurus.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/taurus.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_taurus
 
             Case "Gemini"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\gemini.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/gemini.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_gemini
 
             Case "Pisces"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\pisces.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/pisces.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_pisces
 
             Case "Capricorn"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\capricorn.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/capricorn.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_capricorn
 
             Case "Scorpio"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\scorpio.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/scorpio.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_scorpio
 
             Case "Sagittarius"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\sagittarius.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/sagittarius.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_sagittarius
 
             Case "fire signs"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\fire_signs.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/fire_signs.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_fire_signs
 
             Case "earth signs"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\earth_signs.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/earth_signs.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_earth_signs
 
             Case "air signs"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\air_signs.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/air_signs.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_air_signs
 
             Case "water signs"
-                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "\water_signs.png")
+                frm_carddetails.PictureBox_sign.Image = Drawing.Image.FromFile(signs_path & "/water_signs.png")
                 frm_carddetails.txt_astro_sign.Text = tsg_definitions.sg_water_signs
 
             ' Unlisted or empty signs hide the picture and clear the text rather than keep the
@@ -208,63 +208,63 @@ Module mdl_tarot_main
         ' Else.
         Select Case pack_array(cardNum).sg_planet
             Case "Moon"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\moon.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/moon.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_moon
 
             Case "Sun"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\sun.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/sun.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_sun
 
             Case "Mercury"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\mercury.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/mercury.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_mercury
 
             Case "Venus"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\venus.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/venus.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_venus
 
-            Case "Mars'"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\mars.jpg")
+            Case "Mars"
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/mars.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_mars
 
             Case "Jupiter"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\jupiter.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/jupiter.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_jupiter
 
             Case "Saturn"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\saturn.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/saturn.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_saturn
 
             Case "Uranus"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\uranus.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/uranus.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_uranus
 
             Case "Neptune"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\neptune.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/neptune.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_neptune
 
             Case "Pluto"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\pluto.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/pluto.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_pluto
 
             Case "Chiron"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\chiron.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/chiron.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_chiron
 
             Case "Fire Planets"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\fire_planets.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/fire_planets.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_fire_planets
 
             Case "Air Planets"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\air_planets.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/air_planets.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_air_planets
 
             Case "Earth Planets"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\earth_planets.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/earth_planets.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_earth_planets
 
             Case "Water Planets"
-                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "\water_planets.jpg")
+                frm_carddetails.PictureBox_planet.Image = Drawing.Image.FromFile(planets_path & "/water_planets.jpg")
                 frm_carddetails.txt_planets.Text = tsg_definitions.sg_water_planets
 
             Case Else
@@ -326,9 +326,9 @@ Module mdl_tarot_main
 
         set_controls(8)
 
-        ' For example, a deck_root_path of root and a selected deck of Classic give root\Classic\.
-        ' The trailing backslash is relied on when image files are appended.
-        deck_path = deck_root_path & "\" & frm_Main.combo_select_deck.Text & "\"
+        ' For example, a deck_root_path of root and a selected deck of Classic give root/Classic/.
+        ' The trailing slash is relied on when image files are appended.
+        deck_path = deck_root_path & "/" & frm_Main.combo_select_deck.Text & "/"
 
         load_card_array()
         load_definitions()
