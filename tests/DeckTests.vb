@@ -1,0 +1,102 @@
+Public Class DeckTests
+
+    <Fact>
+    Public Sub Hover_names_a_card_and_a_double_click_opens_its_details()
+        WithProgram(Sub()
+                        Raise(Forms.frm_Main.PictureBox1, "OnMouseEnter")
+                        Assert.Equal("The Fool   Major Arcana", Forms.frm_Main.txt_user_msg.Text)
+                        Raise(Forms.frm_Main.PictureBox23, "OnMouseEnter")
+                        Assert.Equal("Ace of Cups  -  Minor Arcana", Forms.frm_Main.txt_user_msg.Text)
+
+                        Raise(Forms.frm_Main.PictureBox5, "OnDoubleClick")
+                        Dim details As frm_carddetails = Forms.frm_carddetails
+                        Assert.True(details.Visible)
+                        Assert.NotNull(details.card_zoombox.Image)
+                        Assert.Equal("THE EMPEROR", details.txt_card_name_label.Text)
+                        Assert.Equal("Structure, authority and firm leadership." & vbNewLine & vbNewLine & "Rigidity, domination or a lack of discipline.", details.txt_interpretation.Text)
+                        Assert.Equal(tsg_definitions.sg_fire, details.txt_element.Text)
+                        Assert.Equal(tsg_definitions.sg_aries, details.txt_astro_sign.Text)
+                        Assert.Equal(tsg_definitions.sg_4, details.txt_numerology.Text)
+                        Assert.True(details.PictureBox_sign.Visible)
+
+                        details.btn_swords14.PerformClick()
+                        Assert.Equal("KING OF SWORDS", details.txt_card_name_label.Text)
+                        Assert.Equal(tsg_definitions.sg_air_signs, details.txt_astro_sign.Text)
+                        Assert.Equal(tsg_definitions.sg_14, details.txt_numerology.Text)
+                        details.btn_card1.PerformClick()
+                        Assert.Equal("THE FOOL", details.txt_card_name_label.Text)
+                        Assert.False(details.PictureBox_sign.Visible)
+
+                        details.Button1.PerformClick()
+                        Assert.False(details.Visible)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_card_ruled_by_Mars_shows_Mars()
+        WithProgram(Sub()
+                        show_card_details(16)
+                        Assert.Equal("THE TOWER", Forms.frm_carddetails.txt_card_name_label.Text)
+                        Assert.Equal(tsg_definitions.sg_mars, Forms.frm_carddetails.txt_planets.Text)
+                        Assert.True(Forms.frm_carddetails.PictureBox_planet.Visible)
+                        Forms.frm_carddetails.Button2.PerformClick()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_note_is_saved_when_its_box_loses_focus_and_comes_back_for_that_card()
+        WithProgram(Sub()
+                        Dim details As frm_carddetails = Forms.frm_carddetails
+                        show_card_details(40)
+                        details.txt_user_note.Text = "Drawn twice this month"
+                        Raise(details.txt_user_note, "OnLostFocus")
+                        Assert.Contains("{40}Drawn twice this month" & vbCrLf, IO.File.ReadAllText(user_path & "/user.tsu"))
+                        show_card_details(41)
+                        Assert.Equal("No note yet.", details.txt_user_note.Text)
+                        load_card_interpretations()
+                        show_card_details(40)
+                        Assert.Equal("Drawn twice this month", details.txt_user_note.Text)
+                        details.Button1.PerformClick()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Size_buttons_and_resizing_lay_the_cards_out_again_but_not_during_a_reading()
+        WithProgram(Sub()
+                        Dim main As frm_Main = Forms.frm_Main
+                        main.btn_max.PerformClick()
+                        Assert.Equal(screen_height, main.Height)
+                        Dim full_card As Size = main.PictureBox78.Size
+                        main.btn_80percent.PerformClick()
+                        Assert.Equal(CInt(screen_height * 0.8), main.Height)
+                        Assert.True(main.PictureBox78.Height < full_card.Height)
+                        Assert.True(main.PictureBox78.Bottom <= main.ClientSize.Height)
+
+                        main.Size = New Size(1200, 900)
+                        Raise(main, "OnResizeEnd")
+                        Assert.True(main.PictureBox78.Right <= main.ClientSize.Width)
+                        Assert.True(main.PictureBox78.Bottom <= main.ClientSize.Height)
+
+                        Dim before As Rectangle = main.PictureBox78.Bounds
+                        set_controls(sg_reading_mode_deciding)
+                        Try
+                            main.btn_max.PerformClick()
+                            Assert.Equal(before, main.PictureBox78.Bounds)
+                            Assert.Equal(900, main.Height)
+                        Finally
+                            set_controls(sg_reading_mode_off)
+                        End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Help_and_the_deck_link_reach_the_shell()
+        WithProgram(Sub()
+                        Forms.frm_Main.btn_help.PerformClick()
+                        Assert.True(ExplorerOpened(archive_path & "/help.html"))
+                        Raise(Forms.frm_Main.lbl_deck_link, "OnClick")
+                        Assert.True(ExplorerOpened("https://en.wikipedia.org/wiki/Tarot"))
+                    End Sub)
+    End Sub
+
+End Class
