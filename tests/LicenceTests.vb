@@ -9,12 +9,6 @@ Public Class LicenceTests
         embedd_installed_date(install_date)
     End Sub
 
-    Private Sub enter_code(ByVal code As String)
-        Forms.frm_enter_license_code.Show()
-        Forms.frm_enter_license_code.txt_license_code.Text = code
-        Forms.frm_enter_license_code.btn_submit_license_code.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub First_start_begins_the_trial_and_an_old_install_date_locks_the_program()
         OnUi(Sub()
@@ -35,7 +29,7 @@ Public Class LicenceTests
                      Assert.True(Forms.frm_enter_license_code.Visible)
                      ' a short code and an eleven-character code that fails the check
                      For Each code As String In {"12345", "ABCDEFGHIJK"}
-                         enter_code(code)
+                         EnterLicenceCode(code)
                          Assert.Equal({"Code Failed|INVALID CODE"}, dialogs)
                          Assert.Equal("** invalid code **", Forms.frm_enter_license_code.txt_license_code.Text)
                          Assert.Equal(sg_trial_expired, license_status)
@@ -54,7 +48,7 @@ Public Class LicenceTests
     Public Sub Debug_window_sets_deletes_and_shows_the_stored_dates()
         WithProgram(Sub()
                         Dim today As String = Format(Now, "MM/dd/yyyy")
-                        enter_code("sg_debug_sg")
+                        EnterLicenceCode("sg_debug_sg")
                         Dim debug_window As frm_debug = Forms.frm_debug
                         Assert.True(debug_window.Visible)
                         Assert.Equal(today, debug_window.txt_registry_date.Text)

@@ -1,9 +1,5 @@
 Public Class ReadingTests
 
-    Private Function shown_cards() As Integer
-        Return Enumerable.Range(1, 12).Count(Function(n) Forms.frm_reading.obj_panel.Controls("PictureBox" & n).Visible)
-    End Function
-
     <Fact>
     Public Sub Preview_lays_out_the_chosen_spread()
         WithProgram(Sub()
@@ -14,7 +10,7 @@ Public Class ReadingTests
                             Dim reading As frm_reading = Forms.frm_reading
                             Assert.True(reading.Visible)
                             Assert.Equal(spread.name, reading.txt_spread_name.Text)
-                            Assert.Equal(spread.cards, shown_cards())
+                            Assert.Equal(spread.cards, ShownCards())
                             Assert.Equal(spread.first, reading.txt_Pos1.Text)
                             For n As Integer = 1 To spread.cards
                                 Dim card As Control = reading.obj_panel.Controls("PictureBox" & n)

@@ -1,16 +1,10 @@
 Public Class SpreadTests
 
-    Private Function shown_cards() As Integer
-        Return Enumerable.Range(1, 12).Count(Function(n) Forms.frm_reading.obj_panel.Controls("PictureBox" & n).Visible)
-    End Function
-
     <Fact>
     Public Sub The_designer_moves_the_reading_window_items_and_saves_a_spread_the_list_loads()
         WithProgram(Sub()
                         Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
-                        Forms.frm_enter_license_code.Show()
-                        Forms.frm_enter_license_code.txt_license_code.Text = "sg_enable_spread_designer_sg"
-                        Forms.frm_enter_license_code.btn_submit_license_code.PerformClick()
+                        EnterLicenceCode("sg_enable_spread_designer_sg")
                         Dim designer As frm_spread_designer = Forms.frm_spread_designer
                         Dim reading As frm_reading = Forms.frm_reading
                         Assert.True(designer.Visible)
@@ -23,7 +17,7 @@ Public Class SpreadTests
                             designer.Button3.PerformClick()
                             Assert.Equal(CInt(50 * spread_width_one_percent), reading.PictureBox1.Left)
                             Assert.Equal("Then", reading.txt_Pos1.Text)
-                            Assert.Equal(4, shown_cards())
+                            Assert.Equal(4, ShownCards())
 
                             designer.btn_allx_plus.PerformClick()
                             Assert.Equal("55", designer.txt_card1L.Text)
@@ -42,9 +36,9 @@ Public Class SpreadTests
                             enumerate_spreads()
                             Assert.Contains("Designed", Forms.frm_Main.combo_select_spread.Items.Cast(Of String)())
                             Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
-                            Assert.Equal(3, shown_cards())
+                            Assert.Equal(3, ShownCards())
                             Forms.frm_Main.combo_select_spread.Text = "Designed"
-                            Assert.Equal(4, shown_cards())
+                            Assert.Equal(4, ShownCards())
                             Assert.Equal("55", designer.txt_card1L.Text)
                             Assert.Equal("Then", reading.txt_Pos1.Text)
                             Assert.Equal(CInt(designer.txt_card2L.Text * spread_width_one_percent), reading.PictureBox2.Left)

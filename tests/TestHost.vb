@@ -89,8 +89,8 @@ Module TestHost
     End Sub
 
     ''' <summary>
-    ''' Runs body on the UI thread with the program started (once for all tests that need no fresh
-    ''' start), the main window idle and no reading under way.
+    ''' Runs body on the UI thread with the program started (once, for all tests that need no fresh
+    ''' start of their own). Each test leaves the main window idle for the next.
     ''' </summary>
     Public Sub WithProgram(ByVal body As Action)
         OnUi(Sub()
@@ -116,6 +116,22 @@ Module TestHost
     Public Sub Raise(ByVal target As Control, ByVal on_event As String)
         target.GetType().GetMethod(on_event, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
                                    Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' How many of the reading window's twelve cards are shown.
+    ''' </summary>
+    Public Function ShownCards() As Integer
+        Return Enumerable.Range(1, 12).Count(Function(n) Forms.frm_reading.obj_panel.Controls("PictureBox" & n).Visible)
+    End Function
+
+    ''' <summary>
+    ''' Types a code into the licence window and submits it.
+    ''' </summary>
+    Public Sub EnterLicenceCode(ByVal code As String)
+        Forms.frm_enter_license_code.Show()
+        Forms.frm_enter_license_code.txt_license_code.Text = code
+        Forms.frm_enter_license_code.btn_submit_license_code.PerformClick()
     End Sub
 
     ''' <summary>
