@@ -23,6 +23,7 @@ Public Class SettingsTests
                             main.combo_select_deck.Text = "Second"
                             main.combo_select_interpretation.Text = "Plain"
                             main.combo_select_skin.Text = "Night"
+                            Assert.True(Forms.frm_skin_preview.Visible)
                             main.combo_select_spread.Text = "Three Card Spread"
                             Forms.frm_reading_options.check_use_reversed.Checked = True
                             use_reversed = False
