@@ -40,17 +40,19 @@ Public Class IniFile
         If line_num >= 0 Then
             lines(line_num) = sg_key & "=" & sg_value
         Else
-            Dim section_end As Integer = -1
-            For i As Integer = 0 To lines.Count - 1
-                If section_end >= 0 AndAlso lines(i).Trim().StartsWith("[") Then Exit For
-                If section_end >= 0 AndAlso lines(i).Trim().Length > 0 Then section_end = i + 1
-                If String.Equals(lines(i).Trim(), "[" & sg_section & "]", StringComparison.OrdinalIgnoreCase) Then section_end = i + 1
-            Next
-            If section_end < 0 Then
+            Dim section_line As Integer = lines.FindIndex(Function(line) is_section(line, sg_section))
+            If section_line < 0 Then
                 lines.Add("[" & sg_section & "]")
-                section_end = lines.Count
+                lines.Add(sg_key & "=" & sg_value)
+            Else
+                ' after the section's last entry, ahead of any blank lines before the next section
+                Dim insert_at As Integer = section_line + 1
+                For i As Integer = section_line + 1 To lines.Count - 1
+                    If lines(i).Trim().StartsWith("[") Then Exit For
+                    If lines(i).Trim().Length > 0 Then insert_at = i + 1
+                Next
+                lines.Insert(insert_at, sg_key & "=" & sg_value)
             End If
-            lines.Insert(section_end, sg_key & "=" & sg_value)
         End If
         System.IO.File.WriteAllLines(ini_path, lines)
     End Sub
@@ -72,12 +74,16 @@ Public Class IniFile
         For i As Integer = 0 To lines.Length - 1
             Dim line As String = lines(i).Trim()
             If line.StartsWith("[") Then
-                in_section = String.Equals(line, "[" & sg_section & "]", StringComparison.OrdinalIgnoreCase)
+                in_section = is_section(line, sg_section)
             ElseIf in_section AndAlso line.Contains("=") Then
                 If String.Equals(line.Substring(0, line.IndexOf("=")).Trim(), sg_key, StringComparison.OrdinalIgnoreCase) Then Return i
             End If
         Next
         Return -1
+    End Function
+
+    Private Function is_section(ByVal line As String, ByVal sg_section As String) As Boolean
+        Return String.Equals(line.Trim(), "[" & sg_section & "]", StringComparison.OrdinalIgnoreCase)
     End Function
 
 End Class
