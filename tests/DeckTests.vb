@@ -27,6 +27,16 @@ Public Class DeckTests
                         Assert.Equal("THE FOOL", details.txt_card_name_label.Text)
                         Assert.False(details.PictureBox_sign.Visible)
 
+                        ' every card of the shipped deck has its name, meanings, element and planet
+                        For card As Integer = 0 To 77
+                            Raise(Forms.frm_Main.Controls("PictureBox" & (card + 1)), "OnDoubleClick")
+                            Assert.Equal(UCase(pack_array(card).sg_cardname), details.txt_card_name_label.Text)
+                            Assert.Equal(interpretation_array_upright(card) & vbNewLine & vbNewLine & interpretation_array_reversed(card), details.txt_interpretation.Text)
+                            Assert.DoesNotContain("unable to find", details.txt_interpretation.Text)
+                            Assert.True(details.PictureBox_element.Visible And details.PictureBox_planet.Visible, "card " & card)
+                        Next
+                        Assert.Empty(dialogs)
+
                         details.Button1.PerformClick()
                         Assert.False(details.Visible)
                     End Sub)
