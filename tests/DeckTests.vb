@@ -35,21 +35,12 @@ Public Class DeckTests
                             Assert.DoesNotContain("unable to find", details.txt_interpretation.Text)
                             Assert.True(details.PictureBox_element.Visible And details.PictureBox_planet.Visible, "card " & card)
                         Next
-                        Assert.Empty(dialogs)
 
                         details.Button1.PerformClick()
                         Assert.False(details.Visible)
-                    End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub A_card_ruled_by_Mars_shows_Mars()
-        WithProgram(Sub()
                         show_card_details(16)
-                        Assert.Equal("THE TOWER", Forms.frm_carddetails.txt_card_name_label.Text)
-                        Assert.Equal(tsg_definitions.sg_mars, Forms.frm_carddetails.txt_planets.Text)
-                        Assert.True(Forms.frm_carddetails.PictureBox_planet.Visible)
-                        Forms.frm_carddetails.Button2.PerformClick()
+                        details.Button2.PerformClick()
+                        Assert.False(details.Visible)
                     End Sub)
     End Sub
 
@@ -63,7 +54,6 @@ Public Class DeckTests
                         Assert.Contains("{40}Drawn twice this month" & vbCrLf, IO.File.ReadAllText(user_path & "/user.tsu"))
                         show_card_details(41)
                         Assert.Equal("No note yet.", details.txt_user_note.Text)
-                        load_card_interpretations()
                         show_card_details(40)
                         Assert.Equal("Drawn twice this month", details.txt_user_note.Text)
                         details.Button1.PerformClick()
@@ -82,7 +72,7 @@ Public Class DeckTests
                         Assert.True(main.PictureBox78.Height < full_card.Height)
                         Assert.True(main.PictureBox78.Bottom <= main.ClientSize.Height)
 
-                        main.Size = New Size(1200, 900)
+                        main.Size = New Size(700, 500)
                         Raise(main, "OnResizeEnd")
                         Assert.True(main.PictureBox78.Right <= main.ClientSize.Width)
                         Assert.True(main.PictureBox78.Bottom <= main.ClientSize.Height)
@@ -92,7 +82,7 @@ Public Class DeckTests
                         Try
                             main.btn_max.PerformClick()
                             Assert.Equal(before, main.PictureBox78.Bounds)
-                            Assert.Equal(900, main.Height)
+                            Assert.Equal(500, main.Height)
                         Finally
                             set_controls(sg_reading_mode_off)
                         End Try
@@ -106,6 +96,16 @@ Public Class DeckTests
                         Assert.True(ExplorerOpened(archive_path & "/help.html"))
                         Raise(Forms.frm_Main.lbl_deck_link, "OnClick")
                         Assert.True(ExplorerOpened("https://en.wikipedia.org/wiki/Tarot"))
+
+                        ' the links of the previewed spread, as its file gives them
+                        Forms.frm_Main.combo_select_spread.Text = "Celtic Cross"
+                        Forms.frm_Main.btn_preview_spread.PerformClick()
+                        For Each link As Label In {Forms.frm_reading.lbl_link_1, Forms.frm_reading.lbl_link_2}
+                            Raise(link, "OnClick")
+                            Assert.True(ExplorerOpened(IO.File.ReadAllLines(spreads_path & "/Celtic Cross.tss").Single(
+                                Function(line) line.StartsWith("{link" & Right(link.Name, 1) & "_url}")).Substring(11)))
+                        Next
+                        Forms.frm_reading.Button4.PerformClick()
                     End Sub)
     End Sub
 

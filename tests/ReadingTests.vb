@@ -56,11 +56,13 @@ Public Class ReadingTests
 
                         ' closing asks first; the question is answered with Cancel and the reading stays
                         reading.Button4.PerformClick()
-                        Assert.Equal(1, dialogs.Count)
-                        Assert.StartsWith("Exit without saving?|", dialogs(0))
+                        Assert.StartsWith("Exit without saving?|", Assert.Single(dialogs))
                         Assert.True(reading.Visible)
+                        dialogs.Clear()
 
                         reading.btn_save_reading.PerformClick()
+                        Assert.StartsWith("Reading saved..|Your reading has been saved as celtic-test", Assert.Single(dialogs))
+                        dialogs.Clear()
                         Assert.True(IO.File.Exists(saved_readings_path & "/celtic-test.html"))
                         Assert.Contains(pack_array(reading_array(10)).sg_imagefile, IO.File.ReadAllText(saved_readings_path & "/celtic-test.html"))
                         Assert.True(ExplorerOpened(saved_readings_path & "/celtic-test.html"))

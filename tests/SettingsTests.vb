@@ -19,9 +19,12 @@ Public Class SettingsTests
                         IO.File.WriteAllText(skins_path & "/Night.skin", "[text]" & vbCrLf & "red=7" & vbCrLf)
                         init()
                         main.Show()
+                        ' not the entries the lists select by themselves, so that only the stored choice gives them
+                        Dim deck As String = main.combo_select_deck.Items(1)
+                        Dim interpretation As String = main.combo_select_interpretation.Items(1)
                         Try
-                            main.combo_select_deck.Text = "Second"
-                            main.combo_select_interpretation.Text = "Plain"
+                            main.combo_select_deck.Text = deck
+                            main.combo_select_interpretation.Text = interpretation
                             main.combo_select_skin.Text = "Night"
                             Assert.True(Forms.frm_skin_preview.Visible)
                             main.combo_select_spread.Text = "Three Card Spread"
@@ -29,13 +32,14 @@ Public Class SettingsTests
                             use_reversed = False
                             skin_text_color.r = 0
 
-                            ' the next start: init(), then the splash's Continue shows the main window
+                            ' the next start: new windows, init(), then the splash's Continue shows the main window
+                            Forms.frm_reading_options = Nothing
                             init()
                             main.Show()
 
-                            Assert.Equal("Second", main.combo_select_deck.Text)
-                            Assert.EndsWith(": Second", main.Text)
-                            Assert.Equal("Plain", main.combo_select_interpretation.Text)
+                            Assert.Equal(deck, main.combo_select_deck.Text)
+                            Assert.EndsWith(": " & deck, main.Text)
+                            Assert.Equal(interpretation, main.combo_select_interpretation.Text)
                             Assert.Equal("Night", main.combo_select_skin.Text)
                             Assert.Equal("Night.skin", current_skin_fn)
                             Assert.Equal(7, skin_text_color.r)

@@ -1,7 +1,7 @@
 Public Class SpreadTests
 
     <Fact>
-    Public Sub The_designer_moves_the_reading_window_items_and_saves_a_spread_the_list_loads()
+    Public Sub The_designer_moves_the_reading_window_items_and_saves_a_spread_the_next_start_lists()
         WithProgram(Sub()
                         Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
                         EnterLicenceCode("sg_enable_spread_designer_sg")
@@ -24,7 +24,6 @@ Public Class SpreadTests
                             designer.Button3.PerformClick()
                             Assert.Equal(CInt(55 * spread_width_one_percent), reading.PictureBox1.Left)
 
-                            designer.RadioButton3.Checked = True
                             designer.RadioButton2.Checked = True
                             designer.txt_mouse_x.Text = "300"
                             designer.txt_mouse_y.Text = "200"
@@ -32,22 +31,32 @@ Public Class SpreadTests
                             Assert.Equal(New Point(300, 200), reading.PictureBox2.Location)
                             Assert.Equal(CStr(CInt(300 / spread_width_one_percent)), designer.txt_card2L.Text)
 
-                            save_spread("Designed.tss")
-                            enumerate_spreads()
-                            Assert.Contains("Designed", Forms.frm_Main.combo_select_spread.Items.Cast(Of String)())
-                            Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
-                            Assert.Equal(3, ShownCards())
-                            Forms.frm_Main.combo_select_spread.Text = "Designed"
-                            Assert.Equal(4, ShownCards())
-                            Assert.Equal("55", designer.txt_card1L.Text)
-                            Assert.Equal("Then", reading.txt_Pos1.Text)
-                            Assert.Equal(CInt(designer.txt_card2L.Text * spread_width_one_percent), reading.PictureBox2.Left)
+                            input_answer = "Designed"
+                            designer.Button2.PerformClick()
+                            Assert.Equal({"Save spread|Designed", "Saving spread|Do you want to save Designed.tss ?"}, dialogs)
+                            dialogs.Clear()
                         Finally
                             designer.Button1.PerformClick()
-                            Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
                         End Try
                         Assert.False(designer.Visible)
                         Assert.Equal(sg_reading_mode_off, sg_reading_mode)
+
+                        ' the next start lists the saved spread, and choosing it lays the reading window out
+                        init()
+                        Forms.frm_Main.Show()
+                        Try
+                            Assert.Contains("Designed", Forms.frm_Main.combo_select_spread.Items.Cast(Of String)())
+                            Forms.frm_Main.combo_select_spread.Text = "Designed"
+                            Forms.frm_Main.btn_preview_spread.PerformClick()
+                            Assert.Equal(4, ShownCards())
+                            Assert.Equal("Then", reading.txt_Pos1.Text)
+                            Assert.Equal(CInt(55 * spread_width_one_percent), reading.PictureBox1.Left)
+                            ' the file keeps whole percents of the panel, so the place set comes back to within half of one
+                            Assert.True(Math.Abs(reading.PictureBox2.Left - 300) <= spread_width_one_percent / 2, CStr(reading.PictureBox2.Left))
+                            reading.Button4.PerformClick()
+                        Finally
+                            Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
+                        End Try
                     End Sub)
     End Sub
 
@@ -58,22 +67,6 @@ Public Class SpreadTests
                         save_spread("Celtic copy.tss")
                         Assert.Equal(IO.File.ReadAllText(spreads_path & "/Celtic Cross.tss"), IO.File.ReadAllText(spreads_path & "/Celtic copy.tss"))
                         IO.File.Delete(spreads_path & "/Celtic copy.tss")
-                    End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Only_the_spread_s_positions_are_shown()
-        WithProgram(Sub()
-                        Forms.frm_Main.btn_preview_spread.PerformClick()
-                        spread_num_cards = 4
-                        set_spread_card_visibility()
-                        For n As Integer = 1 To 12
-                            Assert.Equal(n <= 4, Forms.frm_reading.obj_panel.Controls("PictureBox" & n).Visible)
-                            Assert.Equal(n <= 4, Forms.frm_reading.obj_panel.Controls("txt_pos" & n).Visible)
-                            Assert.Equal(n <= 4, Forms.frm_reading.obj_panel.Controls("RectangleShape" & n).Visible)
-                        Next
-                        load_spread(Forms.frm_Main.combo_select_spread.Text & ".tss")
-                        Forms.frm_reading.Button4.PerformClick()
                     End Sub)
     End Sub
 

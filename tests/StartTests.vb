@@ -9,7 +9,6 @@ Public Class StartTests
                      Assert.True(IO.Directory.Exists(public_folder & "/" & folder), folder)
                  Next
                  Assert.True(IO.File.Exists(public_folder & "/decks/Classic/maj00.jpg"))
-                 Assert.Empty(dialogs)
                  Assert.True(Forms.frm_Main.Visible)
                  Assert.EndsWith(": Classic", Forms.frm_Main.Text)
                  For card As Integer = 1 To 78

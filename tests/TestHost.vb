@@ -4,7 +4,8 @@
 ''' Runs the program's forms on one STA thread, as the program does, and starts the program the way
 ''' its own start does: the splash's timer runs install_folders, then Continue shows frm_Main. The
 ''' public data folder is relative to the working folder here, so each fresh start gets its own.
-''' Message boxes are answered (closed) as they appear and their captions and texts are kept.
+''' Message boxes are answered (closed) as they appear and their captions and texts are kept; an
+''' input box gets input_answer and OK. A test fails on a box it has not looked at and cleared.
 ''' </summary>
 Module TestHost
 
@@ -12,6 +13,7 @@ Module TestHost
     Private ui_thread As Thread
     Private dialog_closer As System.Windows.Forms.Timer
     Public ReadOnly dialogs As New List(Of String)
+    Public input_answer As String
     Private started As Boolean = False
 
     ''' <summary>
@@ -39,6 +41,7 @@ Module TestHost
             work.Add(Sub()
                          Try
                              body()
+                             Assert.Empty(dialogs)
                          Catch ex As Exception
                              failure = ex
                          End Try
@@ -106,6 +109,10 @@ Module TestHost
                 Dim text_field = open_form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 dialogs.Add(open_form.Text & "|" & If(text_field Is Nothing, "", CStr(text_field.GetValue(open_form))))
                 open_form.Close()
+            ElseIf open_form.GetType() Is GetType(Form) AndAlso open_form.Modal Then
+                dialogs.Add(open_form.Text & "|" & input_answer)
+                open_form.Controls.OfType(Of TextBox)().Single().Text = input_answer
+                open_form.AcceptButton.PerformClick()
             End If
         Next
     End Sub
@@ -135,7 +142,7 @@ Module TestHost
     End Sub
 
     ''' <summary>
-    ''' The targets the explorer.exe stand-in has been asked to open.
+    ''' The targets the explorer.exe stand-in has been asked to open, the latest last.
     ''' </summary>
     Public Function ExplorerTargets() As String()
         Dim log As String = Environment.GetEnvironmentVariable("EXPLORER_STUB_LOG")
@@ -143,8 +150,11 @@ Module TestHost
         Return IO.File.ReadAllLines(log)
     End Function
 
+    ''' <summary>
+    ''' Whether target is (or soon becomes) the latest one, so that each call checks a new hand-over.
+    ''' </summary>
     Public Function ExplorerOpened(ByVal target As String) As Boolean
-        Return PumpUntil(Function() ExplorerTargets().Contains(target), 10)
+        Return PumpUntil(Function() ExplorerTargets().LastOrDefault() = target, 10)
     End Function
 
 End Module
