@@ -54,7 +54,7 @@ Partial Class frm_reading_options
         Me.txt_reading_title.Name = "txt_reading_title"
         Me.txt_reading_title.Size = New System.Drawing.Size(416, 20)
         Me.txt_reading_title.TabIndex = 1
-        Me.txt_reading_title.Text = "My Tarot-SG Reading"""
+        Me.txt_reading_title.Text = "My Tarot-SG Reading"
         '
         'txt_reading_savefilename
         '

@@ -35,8 +35,9 @@ Public Class frm_reading_options
         lbl_char_count_title.Text = ctr_reading_title & " of 50 characters used.."
 
         tmp_reading_fName = make_valid_filename(txt_reading_savefilename.Text)
-        ' Counted before ".html" is added, so the count never includes the extension.
+        ' Counted without ".html", so the count never includes the extension and a full name keeps it.
         ctr_reading_fName = Len(tmp_reading_fName)
+        If tmp_reading_fName.EndsWith(".html") Then ctr_reading_fName = ctr_reading_fName - 5
         If ctr_reading_fName > 40 Then
             txt_reading_savefilename.Text = tmp_reading_fName.Substring(0, 40)
         Else

@@ -25,9 +25,9 @@ Public Class frm_saved_readings
 
     Private Sub frm_saved_readings_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
 
-        Me.Top = 0
+        Me.Top = get_user_setting("saved readings", "y", "0")
 
-        Me.Left = 0
+        Me.Left = get_user_setting("saved readings", "x", "0")
 
     End Sub
 

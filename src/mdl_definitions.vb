@@ -102,6 +102,7 @@ Module mdl_definitions
         tsg_definitions.sg_air = read_sg_inistring("{air}")
         tsg_definitions.sg_fire = read_sg_inistring("{fire}")
         tsg_definitions.sg_water = read_sg_inistring("{water}")
+        tsg_definitions.sg_major_arcana = read_sg_inistring("{major arcana}")
 
     End Sub
 

@@ -122,10 +122,11 @@ Module mdl_enumeration_functions
             If file.Name.Substring(Len(file.Name) - 5, 5) = ".skin" Then
                 frm_Main.combo_select_skin.Items.Add(file.Name.Substring(0, Len(file.Name) - 5))
             End If
-            ' The designer picker gets every file with its full name, whatever the extension.
-            frm_spread_designer.combo_select_skin.Items.Add(file.Name)
+            ' The designer picker gets every file with its full name, whatever the extension, once.
+            If Not frm_spread_designer.combo_select_skin.Items.Contains(file.Name) Then frm_spread_designer.combo_select_skin.Items.Add(file.Name)
 
         Next
+        frm_Main.combo_select_skin.SelectedIndex = 0
         skin_enum_in_progress = False
         Dim check_str As String = get_user_setting("settings", "skin", "none")
 

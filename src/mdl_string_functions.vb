@@ -52,7 +52,7 @@ Module mdl_string_functions
         ' drops one character.
         dest = str1.Replace(Chr(33), vbNullString) ' !
         str1 = dest.Replace(Chr(64), vbNullString) ' @
-        dest = str1.Replace(Chr(33), vbNullString) ' !
+        dest = str1.Replace(Chr(63), vbNullString) ' ?
         str1 = dest.Replace(Chr(35), vbNullString) ' #
         dest = str1.Replace(Chr(36), vbNullString) ' $
         str1 = dest.Replace(Chr(37), vbNullString) ' %
@@ -115,13 +115,13 @@ Module mdl_string_functions
 
         ' The value starts straight after the item name and runs up to the next "{". With data
         ' "{name}Bob{age}30" and item "{name}", the value starts at 7 and the scan stops at 10, so
-        ' "Bob" is replaced and "{age}30" is kept.
+        ' "Bob" is replaced and "{age}30" is kept. An empty value stops the scan at once.
         intLocation = intLocation + Len(strItem)
 
         ' the value ends where the next entry starts
-        intValueLocation = intLocation + 1
+        intValueLocation = intLocation
 
-        Do Until intValueLocation = intLength
+        Do Until intValueLocation > intLength
             If (Mid(str_ini_data, intValueLocation, 1) = "{") Then
                 Exit Do
             End If
@@ -136,9 +136,9 @@ Module mdl_string_functions
         str_ini_data = ""
         str_ini_data = strTempString.Substring(0, intLocation - 1)
         str_ini_data = str_ini_data & strNewValue
-        ' If no "{" follows the value, the scan stops at the end and no tail is appended, so the
+        ' If no "{" follows the value, the scan stops past the end and no tail is appended, so the
         ' new value runs to the end of the data.
-        If intValueLocation <> intLength Then
+        If intValueLocation <= intLength Then
             str_ini_data = str_ini_data & strTempString.Substring(intValueLocation - 1, intLength - (intValueLocation - 1))
         End If
         ' re-save the ini file
@@ -170,8 +170,8 @@ Module mdl_string_functions
         intLoc = intLoc + Len(StrItem)
 
 
-        intX = intLoc + 1
-        Do Until intX = Len(str_ini_data)
+        intX = intLoc
+        Do Until intX > Len(str_ini_data)
             If (Mid(str_ini_data, intX, 1) = "{") Then
                 Exit Do
             End If
@@ -263,11 +263,11 @@ Module mdl_string_functions
 
             intTempU = intTempU + 1
             ' Input made only of line breaks or filtered characters makes Asc fail on an empty
-            ' string, so "error" is returned. For example, ' a"b' followed by CR LF gives "a'b".
+            ' string, so "" is returned. For example, ' a"b' followed by CR LF gives "a'b".
             clean_string = strInputString.Substring(intTempX - 1, intTempU - (intTempX - 1))
 
         Catch ex As Exception
-            clean_string = "error"
+            clean_string = ""
         End Try
     End Function
 

@@ -55,8 +55,6 @@ Module mdl_tarot_main
             Exit Sub
         End If
 
-        frm_Main.Cursor = Cursors.WaitCursor
-
         ' Reading modes 1, 2, 3, 4 and 8 return here, before the details form is shown.
         If sg_reading_mode = 1 Then
             Exit Sub
@@ -74,6 +72,8 @@ Module mdl_tarot_main
             Exit Sub
         End If
 
+        frm_Main.Cursor = Cursors.WaitCursor
+
         frm_carddetails.txt_cardnum.Text = cardNum
 
         ' The form is shown first and then filled, so each field below overwrites whatever the
@@ -86,7 +86,9 @@ Module mdl_tarot_main
 
         ' Image.FromFile throws if the file is missing or is not a valid image, and the file stays
         ' locked while the image is in use.
+        Dim previous_image As Image = frm_carddetails.card_zoombox.Image
         frm_carddetails.card_zoombox.Image = Image.FromFile(imglocation)
+        If previous_image IsNot Nothing Then previous_image.Dispose()
         frm_carddetails.txt_card_name_label.Text = UCase(clean_string(pack_array(cardNum).sg_cardname))
         ' The upright and reversed meanings share one text box, separated by a blank line. Both
         ' use the card's interpretation index, not cardNum.

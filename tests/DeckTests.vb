@@ -61,6 +61,25 @@ Public Class DeckTests
     End Sub
 
     <Fact>
+    Public Sub A_notes_file_entry_that_is_empty_or_last_is_read_and_written_whole()
+        Dim notes_path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(notes_path, "{1}{2}Two{3}")
+        Dim reads As New List(Of String)
+        ' a scan that runs past the end never returns, so the work gets a deadline
+        Dim work As Task = Task.Run(Sub()
+                                        Load_sg_inifile(notes_path)
+                                        reads.Add(read_sg_inistring("{1}"))
+                                        reads.Add(read_sg_inistring("{3}"))
+                                        write_sg_inistring(notes_path, "{1}", "One")
+                                        write_sg_inistring(notes_path, "{3}", "Three")
+                                        reads.Add(read_sg_inistring("{3}"))
+                                    End Sub)
+        Assert.True(work.Wait(10000), "the scan did not stop")
+        Assert.Equal({"", "", "Three"}, reads)
+        Assert.Equal("{1}One{2}Two{3}Three", IO.File.ReadAllText(notes_path))
+    End Sub
+
+    <Fact>
     Public Sub Size_buttons_and_resizing_lay_the_cards_out_again_but_not_during_a_reading()
         WithProgram(Sub()
                         Dim main As frm_Main = Forms.frm_Main

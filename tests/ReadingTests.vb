@@ -31,6 +31,11 @@ Public Class ReadingTests
                         Dim options As frm_reading_options = Forms.frm_reading_options
                         Assert.True(options.Visible)
                         Assert.Equal("My Tarot-SG Reading", options.txt_reading_title.Text)
+                        ' a name of 36 characters keeps its extension whole, and a character Windows refuses goes
+                        options.txt_reading_savefilename.Text = "Is this long reading name kept whole?"
+                        Assert.True(PumpUntil(Function() options.txt_reading_savefilename.Text = "Is this long reading name kept whole.html", 5))
+                        Pump(1200)
+                        Assert.Equal("Is this long reading name kept whole.html", options.txt_reading_savefilename.Text)
                         options.txt_reading_savefilename.Text = "celtic-test"
                         Assert.True(PumpUntil(Function() options.txt_reading_savefilename.Text = "celtic-test.html", 5))
                         options.btn_start.PerformClick()
@@ -79,6 +84,10 @@ Public Class ReadingTests
                         Forms.frm_Main.btn_view_saved_readings.PerformClick()
                         Dim saved As frm_saved_readings = Forms.frm_saved_readings
                         Assert.True(saved.Visible)
+                        ' a size change keeps the place the user moved the window to
+                        saved.Location = New Point(150, 90)
+                        saved.Height += 20
+                        Assert.Equal(New Point(150, 90), saved.Location)
                         saved.btn_refresh.PerformClick()
                         saved.list_saved_spreads.SelectedItem = "kept-reading"
                         Raise(saved.list_saved_spreads, "OnDoubleClick")

@@ -11,6 +11,7 @@ Public Class StartTests
                  Assert.True(IO.File.Exists(public_folder & "/decks/Classic/maj00.jpg"))
                  Assert.True(Forms.frm_Main.Visible)
                  Assert.EndsWith(": Classic", Forms.frm_Main.Text)
+                 Assert.Equal("default", get_user_setting("settings", "skin", "none"))
                  For card As Integer = 1 To 78
                      Assert.NotNull(CType(Forms.frm_Main.Controls("PictureBox" & card), PictureBox).Image)
                  Next
