@@ -300,6 +300,9 @@ Partial Public Class frm_spread_designer
     End Sub
 
     Private Sub txt_position_meaning_12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_position_meaning_12.TextChanged
+        If is_init_phase Then
+            Exit Sub
+        End If
         frm_reading.txt_pos_meaning12.Text = txt_position_meaning_12.Text
     End Sub
 

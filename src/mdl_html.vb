@@ -129,7 +129,7 @@ Module mdl_html
         div_cardText1 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_Pos1.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_Pos1.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText1 = div_cardText1 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_Pos1.Text & "</p></div>"
 
@@ -141,14 +141,14 @@ Module mdl_html
         div_cardText2 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos2.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos2.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText2 = div_cardText2 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos2.Text & "</p></div>"
         If spread_num_cards = 2 Then GoTo skip_html2
         div_cardText3 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos3.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos3.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText3 = div_cardText3 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos3.Text & "</p></div>"
 
@@ -156,7 +156,7 @@ Module mdl_html
         div_cardText4 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos4.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos4.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText4 = div_cardText4 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos4.Text & "</p></div>"
 
@@ -164,7 +164,7 @@ Module mdl_html
         div_cardText5 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos5.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos5.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText5 = div_cardText5 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos5.Text & "</p></div>"
 
@@ -172,7 +172,7 @@ Module mdl_html
         div_cardText6 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos6.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos6.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText6 = div_cardText6 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos6.Text & "</p></div>"
 
@@ -181,7 +181,7 @@ Module mdl_html
         div_cardText7 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos7.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos7.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText7 = div_cardText7 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos7.Text & "</p></div>"
 
@@ -190,7 +190,7 @@ Module mdl_html
         div_cardText8 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos8.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos8.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText8 = div_cardText8 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos8.Text & "</p></div>"
 
@@ -199,7 +199,7 @@ Module mdl_html
         div_cardText9 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos9.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos9.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText9 = div_cardText9 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos9.Text & "</p></div>"
 
@@ -208,7 +208,7 @@ Module mdl_html
         div_cardText10 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos10.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos10.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText10 = div_cardText10 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos10.Text & "</p></div>"
 
@@ -217,7 +217,7 @@ Module mdl_html
         div_cardText11 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos11.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos11.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText11 = div_cardText11 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos11.Text & "</p></div>"
 
@@ -226,7 +226,7 @@ Module mdl_html
         div_cardText12 = "<div style=" & Chr(34) & _
         "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos12.Top - 10) & "px ;left: " & _
         Math.Ceiling(frm_reading.txt_pos12.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
-        " ; background-color: #FFFFF ; layer-background-color: #FFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
+        " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText12 = div_cardText12 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos12.Text & "</p></div>"
 skip_html2:

@@ -52,11 +52,12 @@ Module mdl_shuffle_visual
 
     Sub pic_timer_shuffle_proc()
         Dim RndObjGen       As Random                   'instance of random number generator object
+        Dim previous_image As Image
+        If foreground_proc_busy = True Then Exit Sub
         Try
             '----------------------------------------------------------------------------
             'only one process can run at a time----------
             '--------------------------------------------
-            If foreground_proc_busy = True Then Exit Sub
             foreground_proc_busy = True
 
             RndObjGen = New Random()
@@ -70,7 +71,9 @@ Module mdl_shuffle_visual
             End If
 
             Call select_object(RndObj)
+            previous_image = selected_object.Image
             selected_object.Image = Image.FromFile(deck_path & pack_array(RndPic - 1).sg_imagefile)
+            If previous_image IsNot Nothing Then previous_image.Dispose()
             Application.DoEvents()
         Catch ex As Exception
             frm_Main.timer_shuffle_foregrounds.Enabled = False
@@ -85,12 +88,13 @@ end_this_pass:
     Sub background_timer_shuffle_proc()
         Dim RndObjGen       As Random                   'instance of random number generator object
         Dim loop_count As Integer = 0
+        Dim previous_image As Image
+        If background_proc_busy = True Then Exit Sub
         Try
             '--------------------------------------------
             'only one process can run at a time----------
             '--------------------------------------------
             loop_count = 0
-            If background_proc_busy = True Then Exit Sub
             background_proc_busy = True
             RndObjGen = New Random()
 
@@ -103,7 +107,9 @@ again:      RndObj = RndObjGen.Next(1, 79)
             End If
             Call select_object(RndObj)
             shuffle_visual_array(RndObj) = True
+            previous_image = selected_object.Image
             selected_object.Image = Image.FromFile(deck_path & "card_back.jpg")
+            If previous_image IsNot Nothing Then previous_image.Dispose()
             Application.DoEvents()
 
         Catch ex As Exception
