@@ -1,4 +1,0 @@
-Partial Class frm_spread_designer
-    Inherits System.Windows.Forms.Form
-
-End Class
