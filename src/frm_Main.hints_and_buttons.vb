@@ -360,7 +360,7 @@ Partial Public Class frm_Main
   ''' Resizing is refused during a reading, so the layout cannot change under cards that are already
   ''' dealt.
   ''' </summary>
-  Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles btn_max.Click
+  Private Sub btn_max_Click(sender As System.Object, e As System.EventArgs) Handles btn_max.Click
     If sg_reading_mode Then Exit Sub
 
     ' Height must be set before Width, because the next line reads Me.Height back. If the form
@@ -376,7 +376,7 @@ Partial Public Class frm_Main
     resize_form()
   End Sub
 
-  Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles btn_80percent.Click
+  Private Sub btn_80percent_Click(sender As System.Object, e As System.EventArgs) Handles btn_80percent.Click
     ' This uses the same reading-mode guard as the full-height button.
     If sg_reading_mode Then Exit Sub
 
@@ -403,7 +403,7 @@ Partial Public Class frm_Main
   ''' <summary>
   ''' Help and the deck link have no reading-mode check and work during a reading.
   ''' </summary>
-  Private Sub Button1_Click_3(sender As System.Object, e As System.EventArgs) Handles btn_help.Click
+  Private Sub btn_help_Click(sender As System.Object, e As System.EventArgs) Handles btn_help.Click
     ' The file is opened through its shell association, normally the default browser. archive_path
     ' is expected without a trailing slash. If the file cannot be opened, Process.Start
     ' throws, and nothing here catches it.

@@ -528,7 +528,7 @@ Partial Public Class frm_Main
     ''' again only when something re-enables it. Without the second step it would keep ticking every
     ''' Interval for as long as it stayed enabled.
     ''' </summary>
-    Private Sub timer_shuffle_delay_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer_shuffle_phase_delay.Tick
+    Private Sub timer_shuffle_phase_delay_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer_shuffle_phase_delay.Tick
         '
         'Enabled backgrounds timer
         timer_shuffle_backgrounds.Enabled = True
@@ -1053,7 +1053,7 @@ Partial Public Class frm_Main
     ''' defaults. Hide keeps the reading form instance and its contents, where Close would dispose
     ''' it.
     ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_shuffle.Click
+    Private Sub btn_shuffle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_shuffle.Click
         '
         'Check to see if this is the first shuffle, or an update shuffle..
         If is_first_shuffle = True Then
@@ -1157,7 +1157,7 @@ Partial Public Class frm_Main
     ''' leaves it open, so repeated clicks never create a second window. If that form was closed and
     ''' disposed, the next access creates a fresh instance.
     ''' </summary>
-    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_view_saved_readings.Click
+    Private Sub btn_view_saved_readings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_view_saved_readings.Click
         '
         'View tarot-sg database
         frm_saved_readings.Show()
@@ -1284,7 +1284,7 @@ Partial Public Class frm_Main
     ''' This uses the same default-instance behaviour, so repeated clicks reuse one reading window
     ''' rather than opening more.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_preview_spread.Click
+    Private Sub btn_preview_spread_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_preview_spread.Click
         '
         'Show reading form
         frm_reading.Show()

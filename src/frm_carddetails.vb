@@ -7,10 +7,9 @@
 Public Class frm_carddetails
 
     ''' <summary>
-    ''' The Handles clause ties this handler to btn_card1, not the method name. The ButtonNN names
-    ''' do not follow card order. btn_card1 maps to index 0.
+    ''' btn_card1 maps to index 0.
     ''' </summary>
-    Private Sub Button66_Click(sender As System.Object, e As System.EventArgs) Handles btn_card1.Click
+    Private Sub btn_card1_Click(sender As System.Object, e As System.EventArgs) Handles btn_card1.Click
 
         ' txt_cardnum is the only record of the current card. The note save builds its file key
         ' from this text, so it must be set before the card is shown.
@@ -21,63 +20,63 @@ Public Class frm_carddetails
 
     End Sub
 
-    Private Sub Button65_Click(sender As System.Object, e As System.EventArgs) Handles btn_card2.Click
+    Private Sub btn_card2_Click(sender As System.Object, e As System.EventArgs) Handles btn_card2.Click
 
         txt_cardnum.Text = "1"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button64_Click(sender As System.Object, e As System.EventArgs) Handles btn_card3.Click
+    Private Sub btn_card3_Click(sender As System.Object, e As System.EventArgs) Handles btn_card3.Click
 
         txt_cardnum.Text = "2"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button63_Click(sender As System.Object, e As System.EventArgs) Handles btn_card4.Click
+    Private Sub btn_card4_Click(sender As System.Object, e As System.EventArgs) Handles btn_card4.Click
 
         txt_cardnum.Text = "3"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button62_Click(sender As System.Object, e As System.EventArgs) Handles btn_card5.Click
+    Private Sub btn_card5_Click(sender As System.Object, e As System.EventArgs) Handles btn_card5.Click
 
         txt_cardnum.Text = "4"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button61_Click(sender As System.Object, e As System.EventArgs) Handles btn_card6.Click
+    Private Sub btn_card6_Click(sender As System.Object, e As System.EventArgs) Handles btn_card6.Click
 
         txt_cardnum.Text = "5"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button60_Click(sender As System.Object, e As System.EventArgs) Handles btn_card7.Click
+    Private Sub btn_card7_Click(sender As System.Object, e As System.EventArgs) Handles btn_card7.Click
 
         txt_cardnum.Text = "6"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button59_Click(sender As System.Object, e As System.EventArgs) Handles btn_card8.Click
+    Private Sub btn_card8_Click(sender As System.Object, e As System.EventArgs) Handles btn_card8.Click
 
         txt_cardnum.Text = "7"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button58_Click(sender As System.Object, e As System.EventArgs) Handles btn_card9.Click
+    Private Sub btn_card9_Click(sender As System.Object, e As System.EventArgs) Handles btn_card9.Click
 
         txt_cardnum.Text = "8"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button57_Click(sender As System.Object, e As System.EventArgs) Handles btn_card10.Click
+    Private Sub btn_card10_Click(sender As System.Object, e As System.EventArgs) Handles btn_card10.Click
 
         txt_cardnum.Text = "9"
         show_card_details(CInt(txt_cardnum.Text))
@@ -87,28 +86,28 @@ Public Class frm_carddetails
     ''' <summary>
     ''' The Major Arcana buttons are numbered one higher than their index, so btn_card11 maps to 10.
     ''' </summary>
-    Private Sub Button76_Click(sender As System.Object, e As System.EventArgs) Handles btn_card11.Click
+    Private Sub btn_card11_Click(sender As System.Object, e As System.EventArgs) Handles btn_card11.Click
 
         txt_cardnum.Text = "10"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button75_Click(sender As System.Object, e As System.EventArgs) Handles btn_card12.Click
+    Private Sub btn_card12_Click(sender As System.Object, e As System.EventArgs) Handles btn_card12.Click
 
         txt_cardnum.Text = "11"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button74_Click(sender As System.Object, e As System.EventArgs) Handles btn_card13.Click
+    Private Sub btn_card13_Click(sender As System.Object, e As System.EventArgs) Handles btn_card13.Click
 
         txt_cardnum.Text = "12"
         show_card_details(CInt(txt_cardnum.Text))
 
     End Sub
 
-    Private Sub Button73_Click(sender As System.Object, e As System.EventArgs) Handles btn_card14.Click
+    Private Sub btn_card14_Click(sender As System.Object, e As System.EventArgs) Handles btn_card14.Click
 
         txt_cardnum.Text = "13"
         show_card_details(CInt(txt_cardnum.Text))

@@ -62,7 +62,7 @@ Public Class frm_reading_options
         flag_proc_reading_options_busy = False
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_start.Click
+    Private Sub btn_start_Click(sender As Object, e As EventArgs) Handles btn_start.Click
         reading_title = txt_reading_title.Text
         HTML_save_filename = txt_reading_savefilename.Text
 
@@ -75,7 +75,7 @@ Public Class frm_reading_options
         is_first_shuffle = False
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_use_default.Click
+    Private Sub btn_use_default_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_use_default.Click
         txt_reading_savefilename.Text = generate_default_filename()
     End Sub
 

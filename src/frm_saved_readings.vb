@@ -36,13 +36,13 @@ Public Class frm_saved_readings
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles btn_open_folder.Click
+    Private Sub btn_open_folder_Click(sender As System.Object, e As System.EventArgs) Handles btn_open_folder.Click
 
         System.Diagnostics.Process.Start("explorer.exe", saved_readings_path & "/")
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles btn_refresh.Click
+    Private Sub btn_refresh_Click(sender As System.Object, e As System.EventArgs) Handles btn_refresh.Click
 
         enumerate_saved_readings()
 

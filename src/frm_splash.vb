@@ -18,7 +18,7 @@ Public Class frm_splash
         Timer1.Enabled = True
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles btn_agreed.Click
+    Private Sub btn_agreed_Click(sender As System.Object, e As System.EventArgs) Handles btn_agreed.Click
         My.Forms.frm_Main.Show()
         Me.Dispose()
     End Sub

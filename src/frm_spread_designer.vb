@@ -58,7 +58,7 @@ Partial Public Class frm_spread_designer
     ''' Unlike the TextChanged handler, this has no is_init_phase check. Leaving the box always
     ''' copies the name.
     ''' </summary>
-    Private Sub txt_spread_title_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_spread_name.LostFocus
+    Private Sub txt_spread_name_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_spread_name.LostFocus
         frm_reading.txt_spread_name.Text = txt_spread_name.Text
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class frm_spread_designer
     ''' <summary>
     ''' This copies the text without the is_init_phase check used in txt_link1_TextChanged.
     ''' </summary>
-    Private Sub txt_link1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link1_text.LostFocus
+    Private Sub txt_link1_text_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link1_text.LostFocus
 
         frm_reading.lbl_link_1.Text = txt_link1_text.Text
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class frm_spread_designer
     ''' <summary>
     ''' This copies the text without the is_init_phase check used in txt_link2_TextChanged.
     ''' </summary>
-    Private Sub txt_link2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link2_text.LostFocus
+    Private Sub txt_link2_text_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link2_text.LostFocus
 
         frm_reading.lbl_link_2.Text = txt_link2_text.Text
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frm_spread_designer
         spread_description_string = txt_spread_description.Text
     End Sub
 
-    Private Sub txt_spread_title_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_spread_name.TextChanged
+    Private Sub txt_spread_name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_spread_name.TextChanged
         If is_init_phase Then
             Exit Sub
         End If
@@ -341,14 +341,14 @@ Partial Public Class frm_spread_designer
     End Sub
 
 
-    Private Sub txt_link1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_link1_text.TextChanged
+    Private Sub txt_link1_text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_link1_text.TextChanged
         If is_init_phase Then
             Exit Sub
         End If
         frm_reading.lbl_link_1.Text = txt_link1_text.Text
     End Sub
 
-    Private Sub txt_link2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_link2_text.TextChanged
+    Private Sub txt_link2_text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_link2_text.TextChanged
         If is_init_phase Then
             Exit Sub
         End If
