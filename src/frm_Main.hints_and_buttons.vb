@@ -391,7 +391,7 @@ Partial Public Class frm_Main
 
   Private Sub btn_options_Click(sender As System.Object, e As System.EventArgs) Handles btn_options.Click
 
-    Call set_controls(8) '-- do this first as disabling may override viewing
+    Call set_controls(sg_security_locked) '-- do this first as disabling may override viewing
     '-- pass current location of main frm center to help line up options frm
     frm_options.Left = Me.Left + panel_main_control.Left
     frm_options.Top = Me.Top + panel_main_control.Top

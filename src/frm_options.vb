@@ -18,7 +18,7 @@ Public Class frm_options
     ''' </summary>
     Private Sub btn_close_Click(sender As System.Object, e As System.EventArgs) Handles btn_close.Click
         Me.Hide()
-        set_controls(0)
+        set_controls(sg_reading_mode_off)
     End Sub
 
 End Class

@@ -10,8 +10,8 @@ Public Class frm_reading
         txt_pos_meaning1.Visible = True
 
         ' The highlight and meaning label above appear in every mode; the short details below
-        ' appear only in mode 5.
-        If sg_reading_mode <> 5 Then
+        ' appear only in the printing mode.
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -44,7 +44,7 @@ Public Class frm_reading
         txt_pos2.BackColor = Color.Yellow
         txt_pos_meaning2.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -73,7 +73,7 @@ Public Class frm_reading
         txt_pos3.BackColor = Color.Yellow
         txt_pos_meaning3.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -101,7 +101,7 @@ Public Class frm_reading
         txt_pos4.BackColor = Color.Yellow
         txt_pos_meaning4.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -129,7 +129,7 @@ Public Class frm_reading
         txt_pos5.BackColor = Color.Yellow
         txt_pos_meaning5.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -157,7 +157,7 @@ Public Class frm_reading
         txt_pos6.BackColor = Color.Yellow
         txt_pos_meaning6.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -185,7 +185,7 @@ Public Class frm_reading
         txt_pos7.BackColor = Color.Yellow
         txt_pos_meaning7.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -213,7 +213,7 @@ Public Class frm_reading
         txt_pos8.BackColor = Color.Yellow
         txt_pos_meaning8.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -241,7 +241,7 @@ Public Class frm_reading
         txt_pos9.BackColor = Color.Yellow
         txt_pos_meaning9.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -269,7 +269,7 @@ Public Class frm_reading
         txt_pos10.BackColor = Color.Yellow
         txt_pos_meaning10.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -297,7 +297,7 @@ Public Class frm_reading
         txt_pos11.BackColor = Color.Yellow
         txt_pos_meaning11.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -325,7 +325,7 @@ Public Class frm_reading
         txt_pos12.BackColor = Color.Yellow
         txt_pos_meaning12.Visible = True
 
-        If sg_reading_mode <> 5 Then
+        If sg_reading_mode <> sg_reading_mode_printing Then
             Return
         End If
 
@@ -350,82 +350,82 @@ Public Class frm_reading
     Private Sub frm_reading_Disposed(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
         ' This runs when the form is disposed, not when it is hidden. Button4 and saving only hide
         ' the form, so this does not run for them.
-        set_controls(0)
+        set_controls(sg_reading_mode_off)
     End Sub
 
     Private Sub PictureBox1_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox1.DoubleClick
-        ' Double-click opens details only in mode 5, passing the pack index of the card at
+        ' Double-click opens details only in the printing mode, passing the pack index of the card at
         ' position 1.
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(1))
 
     End Sub
 
     Private Sub PictureBox2_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox2.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(2))
 
     End Sub
 
     Private Sub PictureBox3_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox3.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(3))
 
     End Sub
 
     Private Sub PictureBox4_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox4.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(4))
     End Sub
 
     Private Sub PictureBox5_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox5.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(5))
     End Sub
 
     Private Sub PictureBox6_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox6.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(6))
     End Sub
 
     Private Sub PictureBox7_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox7.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(7))
     End Sub
 
     Private Sub PictureBox8_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox8.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(8))
     End Sub
 
     Private Sub PictureBox9_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox9.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(9))
     End Sub
 
     Private Sub PictureBox10_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox10.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(10))
     End Sub
 
     Private Sub PictureBox11_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox11.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(11))
     End Sub
 
     Private Sub PictureBox12_DoubleClick(sender As Object, e As System.EventArgs) Handles PictureBox12.DoubleClick
-        If sg_reading_mode <> 5 Then Return
+        If sg_reading_mode <> sg_reading_mode_printing Then Return
 
         show_card_details(reading_array(12))
     End Sub
@@ -438,10 +438,10 @@ Public Class frm_reading
         Me.Hide()
         frm_short_card_details.Hide()
 
-        ' Both forms are already hidden when the page is built; set_controls(6) follows it.
+        ' Both forms are already hidden when the page is built; the reset follows it.
         make_HTML()
 
-        set_controls(6)
+        set_controls(sg_reset_reading)
 
     End Sub
 
@@ -454,12 +454,12 @@ Public Class frm_reading
     End Sub
 
     ''' <summary>
-    ''' In mode 7, a click moves whichever control is selected in frm_spread_designer to the
-    ''' coordinates tracked by obj_panel_MouseMove.
+    ''' In the spread design mode, a click moves whichever control is selected in
+    ''' frm_spread_designer to the coordinates tracked by obj_panel_MouseMove.
     ''' </summary>
     Private Sub obj_panel_Click(sender As System.Object, e As System.EventArgs) Handles obj_panel.Click
 
-        If sg_reading_mode <> 7 Then Return
+        If sg_reading_mode <> sg_reading_mode_spread_design Then Return
 
         Dim controlname As String
 
@@ -572,9 +572,9 @@ Public Class frm_reading
     End Sub
 
     Private Sub obj_panel_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles obj_panel.MouseMove
-        ' Tracking runs only in designer mode 7. obj_panel_Click reads these values back, so a
-        ' click places the chosen control's top-left corner at the last tracked point.
-        If sg_reading_mode <> 7 Then Return
+        ' Tracking runs only in the spread design mode. obj_panel_Click reads these values back, so
+        ' a click places the chosen control's top-left corner at the last tracked point.
+        If sg_reading_mode <> sg_reading_mode_spread_design Then Return
 
         With frm_spread_designer
 
@@ -597,28 +597,27 @@ Public Class frm_reading
         Dim Msg As String
         Dim response As Integer
 
-        If sg_reading_mode = 5 Then
+        If sg_reading_mode = sg_reading_mode_printing Then
             Msg = "Are you sure you want to close this reading without saving it ?" & vbCrLf & vbCrLf
             Msg = Msg & "To save or print the reading select CANCEL and then use the" & vbCrLf
             Msg = Msg & "SAVE / VIEW / PRINT button"
             Msg = Msg + vbCrLf + vbCrLf
             Msg = Msg & "To exit without saving press OK"
 
-            ' Style 305 is 1 (OK and Cancel) + 48 (exclamation icon) + 256 (second button
-            ' default), so Enter picks Cancel. A return of 2 is Cancel and leaves the reading
+            ' The second button is the default, so Enter picks Cancel, which leaves the reading
             ' open.
-            response = MsgBox(Msg, 305, "Exit without saving?")
-            If response = 2 Then Exit Sub
+            response = MsgBox(Msg, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2, "Exit without saving?")
+            If response = MsgBoxResult.Cancel Then Exit Sub
 
-            ' On OK, call set_controls(6), bring back frm_Main, then hide this form and the short
-            ' card details.
-            set_controls(6)
+            ' On OK, reset the reading, bring back frm_Main, then hide this form and the short card
+            ' details.
+            set_controls(sg_reset_reading)
             frm_Main.Show()
             Me.Hide()
             frm_short_card_details.Hide()
         Else
-            ' Outside mode 5 the form is only hidden. There is no prompt, no set_controls call,
-            ' and frm_Main is not shown.
+            ' Outside the printing mode the form is only hidden. There is no prompt, no set_controls
+            ' call, and frm_Main is not shown.
             Me.Hide()
         End If
     End Sub

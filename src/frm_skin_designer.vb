@@ -48,7 +48,7 @@ Public Class frm_skin_designer
     ''' Hide keeps this instance and its slider positions for reuse.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        mdl_controls.set_controls(0)
+        mdl_controls.set_controls(sg_reading_mode_off)
         Me.Hide()
     End Sub
 End Class

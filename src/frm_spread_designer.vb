@@ -98,7 +98,7 @@ Partial Public Class frm_spread_designer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Hide keeps both form instances and their control values, so reopening shows the last
         ' edits.
-        set_controls(0)
+        set_controls(sg_reading_mode_off)
         frm_reading.Hide()
         Me.Hide()
     End Sub

@@ -142,13 +142,13 @@ Module mdl_definitions
 
             ' The number in the file name is the rank within the suit, not the array index, so
             ' each suit's images restart at 1.
-            pack_array(array_index + 21).sg_imagefile = "cups" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + 21).sg_reversed_imagefile = "cups" & convert_integer_to_double_string(array_index) & "reversed.jpg"
-            pack_array(array_index + 21).sg_suit = "Cups"
+            pack_array(array_index + cups_offset).sg_imagefile = "cups" & convert_integer_to_double_string(array_index) & ".jpg"
+            pack_array(array_index + cups_offset).sg_reversed_imagefile = "cups" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + cups_offset).sg_suit = "Cups"
             ' This element holds only until the [element] section below assigns sg_element for all
             ' 78 cards. After that the deck file's value replaces it, or "error" does when the
             ' file has no key for the card.
-            pack_array(array_index + 21).sg_element = "Water"
+            pack_array(array_index + cups_offset).sg_element = "Water"
 
         Next array_index
 
@@ -157,10 +157,10 @@ Module mdl_definitions
         ' keys in the deck file.
         For array_index = 1 To 14
 
-            pack_array(array_index + 35).sg_imagefile = "wands" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + 35).sg_reversed_imagefile = "wands" & convert_integer_to_double_string(array_index) & "reversed.jpg"
-            pack_array(array_index + 35).sg_suit = "Wands"
-            pack_array(array_index + 35).sg_element = "Fire"
+            pack_array(array_index + wands_offset).sg_imagefile = "wands" & convert_integer_to_double_string(array_index) & ".jpg"
+            pack_array(array_index + wands_offset).sg_reversed_imagefile = "wands" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + wands_offset).sg_suit = "Wands"
+            pack_array(array_index + wands_offset).sg_element = "Fire"
 
         Next array_index
 
@@ -168,10 +168,10 @@ Module mdl_definitions
         ' shorter than the suit name stored in sg_suit.
         For array_index = 1 To 14
 
-            pack_array(array_index + 49).sg_imagefile = "pents" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + 49).sg_reversed_imagefile = "pents" & convert_integer_to_double_string(array_index) & "reversed.jpg"
-            pack_array(array_index + 49).sg_suit = "Pentacles"
-            pack_array(array_index + 49).sg_element = "Earth"
+            pack_array(array_index + pents_offset).sg_imagefile = "pents" & convert_integer_to_double_string(array_index) & ".jpg"
+            pack_array(array_index + pents_offset).sg_reversed_imagefile = "pents" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + pents_offset).sg_suit = "Pentacles"
+            pack_array(array_index + pents_offset).sg_element = "Earth"
 
         Next array_index
 
@@ -179,10 +179,10 @@ Module mdl_definitions
         ' below.
         For array_index = 1 To 14
 
-            pack_array(array_index + 63).sg_imagefile = "swords" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + 63).sg_reversed_imagefile = "swords" & convert_integer_to_double_string(array_index) & "reversed.jpg"
-            pack_array(array_index + 63).sg_suit = "Swords"
-            pack_array(array_index + 63).sg_element = "Air"
+            pack_array(array_index + swords_offset).sg_imagefile = "swords" & convert_integer_to_double_string(array_index) & ".jpg"
+            pack_array(array_index + swords_offset).sg_reversed_imagefile = "swords" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + swords_offset).sg_suit = "Swords"
+            pack_array(array_index + swords_offset).sg_element = "Air"
 
         Next array_index
 

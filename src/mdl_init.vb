@@ -70,7 +70,7 @@ Module mdl_init
         reading_array_ptr = 0
 
         ' SET THE CONTROL FOR THE GLOBAL CURSOR POSITION TO ZERO AS WELL
-        set_controls(0)
+        set_controls(sg_reading_mode_off)
 
         ' NO ENUMERATION ACTIVE AT THIS POINT  -- THIS SHOULD ALWAYS BE FALSE AT THIS POINT
         deck_enum_in_progress = False

@@ -8,7 +8,7 @@ Module mdl_install
 
     Public Sub install_folders()
         frm_splash.list_msg.Items.Clear()
-        frm_splash.lbl_version.Text = "Version " & "2014 - 1.11"
+        frm_splash.lbl_version.Text = "Version " & release_version
         ' The copies run on the UI thread, so DoEvents is what lets the splash list repaint
         ' between steps instead of freezing until the sub returns.
         Application.DoEvents()

@@ -28,9 +28,9 @@ Module mdl_reading
     ''' </summary>
     Public Sub add_to_reading_array(SrcInt As Integer)
         Dim card_num As Integer
-        ' Picks count only in reading mode 4. In any other mode nothing is recorded, shown or
+        ' Picks count only in the picking mode. In any other mode nothing is recorded, shown or
         ' hidden.
-        If sg_reading_mode <> 4 Then Exit Sub
+        If sg_reading_mode <> sg_reading_mode_picking Then Exit Sub
         ' SrcInt is a position in the shuffled deck, not a card number. card_num is the card at
         ' that position; it indexes pack_array and is the value stored in reading_array.
         card_num = shuffle_slot_array(SrcInt).card_number
@@ -283,9 +283,9 @@ Module mdl_reading
         End With
         ' e.g. the second card of a five-card spread shows "Picked 2 of 5".
         frm_Main.txt_user_msg.Text = "Picked " & CStr(reading_array_ptr) & " of " & CStr(mdl_spreads.spread_num_cards)
-        ' The test is equality, so set_controls(5) runs once, on the pick that reaches the spread
+        ' The test is equality, so the printing mode is set once, on the pick that reaches the spread
         ' size. spread_num_cards must not exceed 12, since reading_array has no slot 13.
-        If reading_array_ptr = mdl_spreads.spread_num_cards Then set_controls(5) : Exit Sub
+        If reading_array_ptr = mdl_spreads.spread_num_cards Then set_controls(sg_reading_mode_printing) : Exit Sub
     End Sub
 
     ''' <summary>

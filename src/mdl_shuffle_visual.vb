@@ -12,7 +12,7 @@ Module mdl_shuffle_visual
 
 
     Sub shuffle_init()
-        set_controls(2)
+        set_controls(sg_reading_mode_shuffling)
         foreground_proc_busy = False
         background_proc_busy = False
         shuffle_cards()
@@ -46,7 +46,7 @@ Module mdl_shuffle_visual
             frm_Main.timer_shuffle_backgrounds.Enabled = False
             frm_Main.timer_shuffle_foregrounds.Enabled = False
             frm_Main.timer_shuffle_supervisory.Enabled = False
-            set_controls(3)
+            set_controls(sg_reading_mode_deciding)
         End If
     End Sub
 

@@ -55,20 +55,20 @@ Module mdl_tarot_main
             Exit Sub
         End If
 
-        ' Reading modes 1, 2, 3, 4 and 8 return here, before the details form is shown.
-        If sg_reading_mode = 1 Then
+        ' These five reading modes return here, before the details form is shown.
+        If sg_reading_mode = sg_reading_mode_on Then
             Exit Sub
         End If
-        If sg_reading_mode = 2 Then
+        If sg_reading_mode = sg_reading_mode_shuffling Then
             Exit Sub
         End If
-        If sg_reading_mode = 3 Then
+        If sg_reading_mode = sg_reading_mode_deciding Then
             Exit Sub
         End If
-        If sg_reading_mode = 4 Then
+        If sg_reading_mode = sg_reading_mode_picking Then
             Exit Sub
         End If
-        If sg_reading_mode = 8 Then
+        If sg_reading_mode = sg_security_locked Then
             Exit Sub
         End If
 
@@ -320,13 +320,13 @@ Module mdl_tarot_main
     End Sub
 
     ''' <summary>
-    ''' Rebuilds everything for the deck chosen in combo_select_deck. set_controls(8) and
-    ''' set_controls(0) bracket the loading.
+    ''' Rebuilds everything for the deck chosen in combo_select_deck. The locked and off states
+    ''' bracket the loading.
     ''' </summary>
     Public Sub load_and_populate_deck()
         frm_Main.Cursor = Cursors.WaitCursor
 
-        set_controls(8)
+        set_controls(sg_security_locked)
 
         ' For example, a deck_root_path of root and a selected deck of Classic give root/Classic/.
         ' The trailing slash is relied on when image files are appended.
@@ -340,7 +340,7 @@ Module mdl_tarot_main
         ' reading cards are reset.
         show_pack()
 
-        set_controls(0)
+        set_controls(sg_reading_mode_off)
 
         frm_Main.Cursor = Cursors.Default
     End Sub
