@@ -1,5 +1,3 @@
-Imports System.Drawing.Drawing2D
-
 Public Class frm_saved_readings
 
     Private Sub list_saved_spreads_DoubleClick(sender As System.Object, e As System.EventArgs) Handles list_saved_spreads.DoubleClick

@@ -1,4 +1,3 @@
-Imports System.Drawing.Drawing2D
 Public Class frm_short_card_details
 
     Private Sub txt_interpretation_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_interpretation.KeyDown

@@ -1,11 +1,4 @@
 Imports System.IO
-Imports System.IO.StringReader
-Imports System.Security.Cryptography
-Imports System.Security.Cryptography.RijndaelManaged
-Imports System.Text.Encoding
-Imports System
-Imports System.Reflection
-Imports System.Resources
 
 
 Module mdl_enumeration_functions

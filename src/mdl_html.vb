@@ -1,10 +1,3 @@
-Imports System.Windows.Forms
-Imports System.Drawing
-Imports System.IO
-Imports System.Media
-Imports LORLATOR.mdl_string_functions
-Imports LORLATOR.mdl_interpretations
-
 ''' <summary>
 ''' Builds the saved HTML page for the reading shown on frm_reading. The layout copies the form:
 ''' each position's label, card and shadow takes its top from the form control in pixels and its

@@ -37,7 +37,7 @@ Module mdl_string_functions
     ' ================================================================
     ' make a string a valid filename
     '
-    ' remove any invalid apcg_characters from the filename
+    ' remove any invalid characters from the filename
     ' ================================================================
     Public Function make_valid_filename(ByVal str1 As String) As String
         Dim dest As String
@@ -193,7 +193,7 @@ Module mdl_string_functions
     ' Function clean_string
     '
     ' receives a string (srcStr) and returns a cleaned up version of the input string
-    ' by removing any white space and invalid apcg_characters from the input string
+    ' by removing any white space and invalid characters from the input string
     '
     ' v1.00
     ' ================================================================
@@ -274,26 +274,26 @@ Module mdl_string_functions
     '	text converted to htmlized/g text:
     '   <br>       linebreak, was CHR(10) in ASCII
     Public Function make_string_html(ByVal srcstring As String) As String
-        Dim intToextCount As Integer
+        Dim intCharCode As Integer
         Dim strBuffer As String
         Dim intDO As Integer
         Dim intLength As Integer
 
         intDO = 1
-        intToextCount = 0
+        intCharCode = 0
         intLength = Len(srcstring)
 
         strBuffer = ""
 
         ' A CR LF pair yields a single "<br>", because CR is dropped and LF is converted.
         While intDO <= intLength
-            intToextCount = Asc(Mid(srcstring, intDO))
-            Select Case intToextCount
+            intCharCode = Asc(Mid(srcstring, intDO))
+            Select Case intCharCode
                 Case 10 : strBuffer = strBuffer & "<br>"
                     ' ignore carriage return characters
                 Case 13
                 Case Else
-                    strBuffer = strBuffer & Chr(intToextCount)
+                    strBuffer = strBuffer & Chr(intCharCode)
             End Select
             intDO = intDO + 1
         End While
