@@ -123,8 +123,8 @@ Partial Class frm_carddetails
         Me.txt_cardnum = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btn_finished = New System.Windows.Forms.Button()
+        Me.btn_close = New System.Windows.Forms.Button()
         Me.timer_supervisory = New System.Windows.Forms.Timer(Me.components)
         Me.lbl_astrology_planet = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -1136,29 +1136,29 @@ Partial Class frm_carddetails
         Me.Label8.Text = " Interpretation.."
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'Button1
+        'btn_finished
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Button1.Font = New System.Drawing.Font("Georgia", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(393, 699)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(118, 38)
-        Me.Button1.TabIndex = 171
-        Me.Button1.Text = "FINISHED"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_finished.BackColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.btn_finished.Font = New System.Drawing.Font("Georgia", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_finished.ForeColor = System.Drawing.Color.White
+        Me.btn_finished.Location = New System.Drawing.Point(393, 699)
+        Me.btn_finished.Name = "btn_finished"
+        Me.btn_finished.Size = New System.Drawing.Size(118, 38)
+        Me.btn_finished.TabIndex = 171
+        Me.btn_finished.Text = "FINISHED"
+        Me.btn_finished.UseVisualStyleBackColor = False
         '
-        'Button2
+        'btn_close
         '
-        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(991, 4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(20, 20)
-        Me.Button2.TabIndex = 172
-        Me.Button2.Text = "X"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.btn_close.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn_close.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_close.ForeColor = System.Drawing.Color.White
+        Me.btn_close.Location = New System.Drawing.Point(991, 4)
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(20, 20)
+        Me.btn_close.TabIndex = 172
+        Me.btn_close.Text = "X"
+        Me.btn_close.UseVisualStyleBackColor = False
         '
         'timer_supervisory
         '
@@ -1216,8 +1216,8 @@ Partial Class frm_carddetails
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.lbl_astrology_planet)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_close)
+        Me.Controls.Add(Me.btn_finished)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.txt_user_note)
@@ -1435,8 +1435,8 @@ Partial Class frm_carddetails
     Friend WithEvents txt_cardnum As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btn_finished As System.Windows.Forms.Button
+    Friend WithEvents btn_close As System.Windows.Forms.Button
     Friend WithEvents timer_supervisory As System.Windows.Forms.Timer
     Friend WithEvents lbl_astrology_planet As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

@@ -604,9 +604,9 @@ Public Class frm_carddetails
 
     ''' <summary>
     ''' Hide rather than Close keeps this instance and its field contents for the next Show.
-    ''' ControlBox is off, so this button and Button2 are the only ways to dismiss the window.
+    ''' ControlBox is off, so this button and btn_close are the only ways to dismiss the window.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub btn_finished_Click(sender As System.Object, e As System.EventArgs) Handles btn_finished.Click
 
         ' hides when finished 
         Me.Hide()
@@ -617,7 +617,7 @@ Public Class frm_carddetails
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub btn_close_Click(sender As System.Object, e As System.EventArgs) Handles btn_close.Click
         ' Same as FINISHED. With the title-bar close box disabled, this small X button stands in
         ' for it.
         Me.Hide()

@@ -76,7 +76,7 @@ Partial Class frm_reading
         Me.obj_panel = New System.Windows.Forms.Panel()
         Me.lbl_link_1 = New System.Windows.Forms.Label()
         Me.lbl_link_2 = New System.Windows.Forms.Label()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.btn_close = New System.Windows.Forms.Button()
         Me.btn_save_reading = New System.Windows.Forms.Button()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -650,7 +650,7 @@ Partial Class frm_reading
         Me.obj_panel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.obj_panel.Controls.Add(Me.lbl_link_1)
         Me.obj_panel.Controls.Add(Me.lbl_link_2)
-        Me.obj_panel.Controls.Add(Me.Button4)
+        Me.obj_panel.Controls.Add(Me.btn_close)
         Me.obj_panel.Controls.Add(Me.txt_pos_meaning12)
         Me.obj_panel.Controls.Add(Me.txt_pos_meaning11)
         Me.obj_panel.Controls.Add(Me.txt_pos_meaning10)
@@ -732,17 +732,17 @@ Partial Class frm_reading
         Me.lbl_link_2.Text = "Label1"
         Me.lbl_link_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'Button4
+        'btn_close
         '
-        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.ForeColor = System.Drawing.Color.White
-        Me.Button4.Location = New System.Drawing.Point(993, 7)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(20, 20)
-        Me.Button4.TabIndex = 212
-        Me.Button4.TabStop = False
-        Me.Button4.Text = "X"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.btn_close.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_close.ForeColor = System.Drawing.Color.White
+        Me.btn_close.Location = New System.Drawing.Point(993, 7)
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(20, 20)
+        Me.btn_close.TabIndex = 212
+        Me.btn_close.TabStop = False
+        Me.btn_close.Text = "X"
+        Me.btn_close.UseVisualStyleBackColor = True
         '
         'btn_save_reading
         '
@@ -845,7 +845,7 @@ Partial Class frm_reading
     Friend WithEvents RectangleShape12 As System.Windows.Forms.Label
     Friend WithEvents obj_panel As System.Windows.Forms.Panel
     Friend WithEvents btn_save_reading As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btn_close As System.Windows.Forms.Button
     Friend WithEvents lbl_link_1 As System.Windows.Forms.Label
     Friend WithEvents lbl_link_2 As System.Windows.Forms.Label
 End Class

@@ -348,7 +348,7 @@ Public Class frm_reading
     End Sub
 
     Private Sub frm_reading_Disposed(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
-        ' This runs when the form is disposed, not when it is hidden. Button4 and saving only hide
+        ' This runs when the form is disposed, not when it is hidden. btn_close and saving only hide
         ' the form, so this does not run for them.
         set_controls(sg_reading_mode_off)
     End Sub
@@ -593,7 +593,7 @@ Public Class frm_reading
         End With
     End Sub
 
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+    Private Sub btn_close_Click(sender As System.Object, e As System.EventArgs) Handles btn_close.Click
         Dim Msg As String
         Dim response As Integer
 

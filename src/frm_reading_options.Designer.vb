@@ -31,7 +31,7 @@ Partial Class frm_reading_options
         Me.lbl_reading_title = New System.Windows.Forms.Label()
         Me.lbl_char_count_title = New System.Windows.Forms.Label()
         Me.btn_start = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btn_cancel = New System.Windows.Forms.Button()
         Me.timer_input_monitor = New System.Windows.Forms.Timer(Me.components)
         Me.lbl_char_count_filename = New System.Windows.Forms.Label()
         Me.btn_use_default = New System.Windows.Forms.Button()
@@ -100,14 +100,14 @@ Partial Class frm_reading_options
         Me.btn_start.Text = "Start Shuffling"
         Me.btn_start.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btn_cancel
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 213)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(130, 28)
-        Me.Button2.TabIndex = 7
-        Me.Button2.Text = "Cancel"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btn_cancel.Location = New System.Drawing.Point(12, 213)
+        Me.btn_cancel.Name = "btn_cancel"
+        Me.btn_cancel.Size = New System.Drawing.Size(130, 28)
+        Me.btn_cancel.TabIndex = 7
+        Me.btn_cancel.Text = "Cancel"
+        Me.btn_cancel.UseVisualStyleBackColor = True
         '
         'timer_input_monitor
         '
@@ -141,7 +141,7 @@ Partial Class frm_reading_options
         Me.ControlBox = False
         Me.Controls.Add(Me.btn_use_default)
         Me.Controls.Add(Me.lbl_char_count_filename)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btn_cancel)
         Me.Controls.Add(Me.btn_start)
         Me.Controls.Add(Me.lbl_char_count_title)
         Me.Controls.Add(Me.lbl_reading_title)
@@ -167,7 +167,7 @@ Partial Class frm_reading_options
     Friend WithEvents lbl_reading_title As System.Windows.Forms.Label
     Friend WithEvents lbl_char_count_title As System.Windows.Forms.Label
     Friend WithEvents btn_start As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btn_cancel As System.Windows.Forms.Button
     Friend WithEvents timer_input_monitor As System.Windows.Forms.Timer
     Friend WithEvents lbl_char_count_filename As System.Windows.Forms.Label
     Friend WithEvents btn_use_default As System.Windows.Forms.Button

@@ -27,7 +27,7 @@ Partial Class frm_splash
         Me.txt_dir_msg = New System.Windows.Forms.Label()
         Me.txt_files_copied = New System.Windows.Forms.Label()
         Me.list_msg = New System.Windows.Forms.ListBox()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.timer_install = New System.Windows.Forms.Timer(Me.components)
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -73,9 +73,9 @@ Partial Class frm_splash
         Me.list_msg.Size = New System.Drawing.Size(330, 228)
         Me.list_msg.TabIndex = 3
         '
-        'Timer1
+        'timer_install
         '
-        Me.Timer1.Interval = 1500
+        Me.timer_install.Interval = 1500
         '
         'Label3
         '
@@ -231,7 +231,7 @@ Partial Class frm_splash
     Friend WithEvents txt_dir_msg As System.Windows.Forms.Label
     Friend WithEvents txt_files_copied As System.Windows.Forms.Label
     Friend WithEvents list_msg As System.Windows.Forms.ListBox
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents timer_install As System.Windows.Forms.Timer
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label

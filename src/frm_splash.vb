@@ -1,8 +1,8 @@
 Public Class frm_splash
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+    Private Sub timer_install_Tick(sender As System.Object, e As System.EventArgs) Handles timer_install.Tick
         ' Stopped first so the install runs only once.
-        Timer1.Enabled = False
+        timer_install.Enabled = False
         mdl_install.install_folders()
     End Sub
 
@@ -15,7 +15,7 @@ Public Class frm_splash
 
     Private Sub frm_splash_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Install waits 1.5 s, so the splash is on screen before work begins.
-        Timer1.Enabled = True
+        timer_install.Enabled = True
     End Sub
 
     Private Sub btn_agreed_Click(sender As System.Object, e As System.EventArgs) Handles btn_agreed.Click

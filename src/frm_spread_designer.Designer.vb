@@ -21,7 +21,7 @@ Partial Class frm_spread_designer
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btn_save_spread As System.Windows.Forms.Button
     Friend WithEvents txt_spread_name As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents txt_link1_text As System.Windows.Forms.TextBox
@@ -30,7 +30,7 @@ Partial Class frm_spread_designer
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents txt_spread_description As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_close As System.Windows.Forms.Button
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -135,7 +135,7 @@ Partial Class frm_spread_designer
     Friend WithEvents txt_nameT As System.Windows.Forms.TextBox
     Friend WithEvents txt_nameL As System.Windows.Forms.TextBox
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btn_apply_changes As System.Windows.Forms.Button
     Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents combo_spread_num_cards As System.Windows.Forms.ComboBox

@@ -8,7 +8,7 @@ Partial Class frm_spread_designer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_spread_designer))
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btn_save_spread = New System.Windows.Forms.Button()
         Me.txt_spread_name = New System.Windows.Forms.TextBox()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.txt_link1_text = New System.Windows.Forms.TextBox()
@@ -17,7 +17,7 @@ Partial Class frm_spread_designer
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.txt_spread_description = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_close = New System.Windows.Forms.Button()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.scroll_descrW = New System.Windows.Forms.VScrollBar()
@@ -94,7 +94,7 @@ Partial Class frm_spread_designer
         Me.RadioButton3 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.btn_apply_changes = New System.Windows.Forms.Button()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
@@ -156,14 +156,14 @@ Partial Class frm_spread_designer
         Me.TabPage6.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Button2
+        'btn_save_spread
         '
-        Me.Button2.Location = New System.Drawing.Point(887, 254)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(141, 28)
-        Me.Button2.TabIndex = 75
-        Me.Button2.Text = "SAVE SPREAD"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btn_save_spread.Location = New System.Drawing.Point(887, 254)
+        Me.btn_save_spread.Name = "btn_save_spread"
+        Me.btn_save_spread.Size = New System.Drawing.Size(141, 28)
+        Me.btn_save_spread.TabIndex = 75
+        Me.btn_save_spread.Text = "SAVE SPREAD"
+        Me.btn_save_spread.UseVisualStyleBackColor = True
         '
         'txt_spread_name
         '
@@ -225,17 +225,17 @@ Partial Class frm_spread_designer
         Me.txt_spread_description.Size = New System.Drawing.Size(464, 137)
         Me.txt_spread_description.TabIndex = 137
         '
-        'Button1
+        'btn_close
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(1001, 0)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(20, 20)
-        Me.Button1.TabIndex = 168
-        Me.Button1.Text = "X"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_close.BackColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.btn_close.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_close.ForeColor = System.Drawing.Color.White
+        Me.btn_close.Location = New System.Drawing.Point(1001, 0)
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(20, 20)
+        Me.btn_close.TabIndex = 168
+        Me.btn_close.Text = "X"
+        Me.btn_close.UseVisualStyleBackColor = False
         '
         'TabPage3
         '
@@ -994,14 +994,14 @@ Partial Class frm_spread_designer
         Me.RadioButton1.Text = "Card 1"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btn_apply_changes
         '
-        Me.Button3.Location = New System.Drawing.Point(750, 254)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(131, 28)
-        Me.Button3.TabIndex = 206
-        Me.Button3.Text = "APPLY CHANGES"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btn_apply_changes.Location = New System.Drawing.Point(750, 254)
+        Me.btn_apply_changes.Name = "btn_apply_changes"
+        Me.btn_apply_changes.Size = New System.Drawing.Size(131, 28)
+        Me.btn_apply_changes.TabIndex = 206
+        Me.btn_apply_changes.Text = "APPLY CHANGES"
+        Me.btn_apply_changes.UseVisualStyleBackColor = True
         '
         'TabPage1
         '
@@ -1497,9 +1497,9 @@ Partial Class frm_spread_designer
         Me.ClientSize = New System.Drawing.Size(1030, 284)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label29)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_apply_changes)
+        Me.Controls.Add(Me.btn_save_spread)
+        Me.Controls.Add(Me.btn_close)
         Me.Controls.Add(Me.TabControl1)
         Me.Font = New System.Drawing.Font("Georgia", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -10,9 +10,9 @@ Partial Public Class frm_spread_designer
         Me.Top = 0
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btn_save_spread_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save_spread.Click
         Dim filename As String = frm_Main.combo_select_spread.Text + ".tss"
-        Dim answer As Integer = 7
+        Dim answer As Integer = MsgBoxResult.No
         filename = InputBox("What filename to save ?", "Save spread", frm_Main.combo_select_spread.Text + ".tss")
         ' InputBox returns an empty string both on Cancel and on an emptied box, and either ends
         ' the save here.
@@ -25,14 +25,14 @@ Partial Public Class frm_spread_designer
             filename = filename + ".tss"
         End If
         answer = MsgBox("Do you want to save " + filename + " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Saving spread")
-        ' 7 is the value of MsgBoxResult.No, so only an explicit No stops the save.
-        If answer = 7 Then
+        ' Only an explicit No stops the save.
+        If answer = MsgBoxResult.No Then
             Exit Sub
         End If
 
 
-        ' This is the same step Button3 runs on its own. It is kept ahead of save_spread so the
-        ' write comes after it.
+        ' This is the same step btn_apply_changes runs on its own. It is kept ahead of save_spread so
+        ' the write comes after it.
         spread_designer_show_changes()
         save_spread(filename)
 
@@ -95,7 +95,7 @@ Partial Public Class frm_spread_designer
         spread_description_string = read_sg_inistring("{spread_description}")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
         ' Hide keeps both form instances and their control values, so reopening shows the last
         ' edits.
         set_controls(sg_reading_mode_off)
@@ -336,7 +336,7 @@ Partial Public Class frm_spread_designer
         frm_reading.txt_spread_name.Text = txt_spread_name.Text
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btn_apply_changes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_apply_changes.Click
         spread_designer_show_changes()
     End Sub
 

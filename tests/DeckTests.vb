@@ -36,10 +36,10 @@ Public Class DeckTests
                             Assert.True(details.PictureBox_element.Visible And details.PictureBox_planet.Visible, "card " & card)
                         Next
 
-                        details.Button1.PerformClick()
+                        details.btn_finished.PerformClick()
                         Assert.False(details.Visible)
                         show_card_details(16)
-                        details.Button2.PerformClick()
+                        details.btn_close.PerformClick()
                         Assert.False(details.Visible)
                     End Sub)
     End Sub
@@ -56,7 +56,7 @@ Public Class DeckTests
                         Assert.Equal("No note yet.", details.txt_user_note.Text)
                         show_card_details(40)
                         Assert.Equal("Drawn twice this month", details.txt_user_note.Text)
-                        details.Button1.PerformClick()
+                        details.btn_finished.PerformClick()
                     End Sub)
     End Sub
 
@@ -124,7 +124,7 @@ Public Class DeckTests
                             Assert.True(ExplorerOpened(IO.File.ReadAllLines(spreads_path & "/Celtic Cross.tss").Single(
                                 Function(line) line.StartsWith("{link" & Right(link.Name, 1) & "_url}")).Substring(11)))
                         Next
-                        Forms.frm_reading.Button4.PerformClick()
+                        Forms.frm_reading.btn_close.PerformClick()
                     End Sub)
     End Sub
 

@@ -16,7 +16,7 @@ Public Class ReadingTests
                                 Dim card As Control = reading.obj_panel.Controls("PictureBox" & n)
                                 Assert.True(reading.obj_panel.ClientRectangle.Contains(card.Bounds), "card " & n & " leaves the panel")
                             Next
-                            reading.Button4.PerformClick()
+                            reading.btn_close.PerformClick()
                             Assert.False(reading.Visible)
                         Next
                     End Sub)
@@ -60,7 +60,7 @@ Public Class ReadingTests
                                      Forms.frm_short_card_details.txt_interpretation.Text)
 
                         ' closing asks first; the question is answered with Cancel and the reading stays
-                        reading.Button4.PerformClick()
+                        reading.btn_close.PerformClick()
                         Assert.StartsWith("Exit without saving?|", Assert.Single(dialogs))
                         Assert.True(reading.Visible)
                         dialogs.Clear()

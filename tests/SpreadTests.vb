@@ -14,14 +14,14 @@ Public Class SpreadTests
                             designer.txt_card1L.Text = "50"
                             designer.txt_card1_position.Text = "Then"
                             designer.combo_spread_num_cards.Text = "4"
-                            designer.Button3.PerformClick()
+                            designer.btn_apply_changes.PerformClick()
                             Assert.Equal(CInt(50 * spread_width_one_percent), reading.PictureBox1.Left)
                             Assert.Equal("Then", reading.txt_Pos1.Text)
                             Assert.Equal(4, ShownCards())
 
                             designer.btn_allx_plus.PerformClick()
                             Assert.Equal("55", designer.txt_card1L.Text)
-                            designer.Button3.PerformClick()
+                            designer.btn_apply_changes.PerformClick()
                             Assert.Equal(CInt(55 * spread_width_one_percent), reading.PictureBox1.Left)
 
                             designer.RadioButton2.Checked = True
@@ -32,11 +32,11 @@ Public Class SpreadTests
                             Assert.Equal(CStr(CInt(300 / spread_width_one_percent)), designer.txt_card2L.Text)
 
                             input_answer = "Designed"
-                            designer.Button2.PerformClick()
+                            designer.btn_save_spread.PerformClick()
                             Assert.Equal({"Save spread|Designed", "Saving spread|Do you want to save Designed.tss ?"}, dialogs)
                             dialogs.Clear()
                         Finally
-                            designer.Button1.PerformClick()
+                            designer.btn_close.PerformClick()
                         End Try
                         Assert.False(designer.Visible)
                         Assert.Equal(sg_reading_mode_off, sg_reading_mode)
@@ -53,7 +53,7 @@ Public Class SpreadTests
                             Assert.Equal(CInt(55 * spread_width_one_percent), reading.PictureBox1.Left)
                             ' the file keeps whole percents of the panel, so the place set comes back to within half of one
                             Assert.True(Math.Abs(reading.PictureBox2.Left - 300) <= spread_width_one_percent / 2, CStr(reading.PictureBox2.Left))
-                            reading.Button4.PerformClick()
+                            reading.btn_close.PerformClick()
                         Finally
                             Forms.frm_Main.combo_select_spread.Text = "Three Card Spread"
                         End Try
