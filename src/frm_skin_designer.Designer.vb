@@ -37,10 +37,10 @@ Partial Class frm_skin_designer
         Me.scroll_shadowB = New System.Windows.Forms.HScrollBar()
         Me.scroll_shadowG = New System.Windows.Forms.HScrollBar()
         Me.scroll_shadowR = New System.Windows.Forms.HScrollBar()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btn_save_skin = New System.Windows.Forms.Button()
         Me.txt_color_test = New System.Windows.Forms.Label()
         Me.txt_shadow_text = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_close = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label4
@@ -177,14 +177,14 @@ Partial Class frm_skin_designer
         Me.scroll_shadowR.Size = New System.Drawing.Size(192, 19)
         Me.scroll_shadowR.TabIndex = 16
         '
-        'Button2
+        'btn_save_skin
         '
-        Me.Button2.Location = New System.Drawing.Point(9, 318)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(209, 31)
-        Me.Button2.TabIndex = 24
-        Me.Button2.Text = "SAVE"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btn_save_skin.Location = New System.Drawing.Point(9, 318)
+        Me.btn_save_skin.Name = "btn_save_skin"
+        Me.btn_save_skin.Size = New System.Drawing.Size(209, 31)
+        Me.btn_save_skin.TabIndex = 24
+        Me.btn_save_skin.Text = "SAVE"
+        Me.btn_save_skin.UseVisualStyleBackColor = True
         '
         'txt_color_test
         '
@@ -206,17 +206,17 @@ Partial Class frm_skin_designer
         Me.txt_shadow_text.TabIndex = 27
         Me.txt_shadow_text.Text = " "
         '
-        'Button1
+        'btn_close
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(198, -1)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(20, 20)
-        Me.Button1.TabIndex = 173
-        Me.Button1.Text = "X"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_close.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btn_close.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_close.ForeColor = System.Drawing.Color.White
+        Me.btn_close.Location = New System.Drawing.Point(198, -1)
+        Me.btn_close.Name = "btn_close"
+        Me.btn_close.Size = New System.Drawing.Size(20, 20)
+        Me.btn_close.TabIndex = 173
+        Me.btn_close.Text = "X"
+        Me.btn_close.UseVisualStyleBackColor = False
         '
         'frm_skin_designer
         '
@@ -225,10 +225,10 @@ Partial Class frm_skin_designer
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(230, 365)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_close)
         Me.Controls.Add(Me.txt_shadow_text)
         Me.Controls.Add(Me.txt_color_test)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btn_save_skin)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label7)
@@ -269,8 +269,8 @@ Partial Class frm_skin_designer
     Friend WithEvents scroll_shadowB As System.Windows.Forms.HScrollBar
     Friend WithEvents scroll_shadowG As System.Windows.Forms.HScrollBar
     Friend WithEvents scroll_shadowR As System.Windows.Forms.HScrollBar
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btn_save_skin As System.Windows.Forms.Button
     Friend WithEvents txt_color_test As System.Windows.Forms.Label
     Friend WithEvents txt_shadow_text As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_close As System.Windows.Forms.Button
 End Class

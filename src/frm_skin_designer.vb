@@ -41,13 +41,13 @@ Public Class frm_skin_designer
         set_text_color()
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btn_save_skin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save_skin.Click
         save_skin(current_skin_fn)
     End Sub
     ''' <summary>
     ''' Hide keeps this instance and its slider positions for reuse.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btn_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
         mdl_controls.set_controls(sg_reading_mode_off)
         Me.Hide()
     End Sub

@@ -75,7 +75,7 @@ Partial Public Class frm_spread_designer
     End Sub
 
     ''' <summary>
-    ''' This copies the text without the is_init_phase check used in txt_link1_TextChanged.
+    ''' This copies the text without the is_init_phase check used in txt_link1_text_TextChanged.
     ''' </summary>
     Private Sub txt_link1_text_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link1_text.LostFocus
 
@@ -83,7 +83,7 @@ Partial Public Class frm_spread_designer
     End Sub
 
     ''' <summary>
-    ''' This copies the text without the is_init_phase check used in txt_link2_TextChanged.
+    ''' This copies the text without the is_init_phase check used in txt_link2_text_TextChanged.
     ''' </summary>
     Private Sub txt_link2_text_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_link2_text.LostFocus
 
