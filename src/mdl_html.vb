@@ -120,8 +120,8 @@ Module mdl_html
         ' up: if spread_width_one_percent is 9.6, a Left of 300 gives 31.25 and is written as 32%.
         ' The label sits 10 px above its form text box, so a Top of 200 writes top: 190px.
         div_cardText1 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_Pos1.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_Pos1.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_Pos1.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_Pos1.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText1 = div_cardText1 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_Pos1.Text & "</p></div>"
@@ -132,39 +132,39 @@ Module mdl_html
         ' the form and from reading_array.
         If spread_num_cards = 1 Then GoTo skip_html2
         div_cardText2 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos2.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos2.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos2.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos2.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText2 = div_cardText2 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos2.Text & "</p></div>"
         If spread_num_cards = 2 Then GoTo skip_html2
         div_cardText3 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos3.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos3.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos3.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos3.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText3 = div_cardText3 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos3.Text & "</p></div>"
 
         If spread_num_cards = 3 Then GoTo skip_html2
         div_cardText4 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos4.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos4.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos4.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos4.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText4 = div_cardText4 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos4.Text & "</p></div>"
 
         If spread_num_cards = 4 Then GoTo skip_html2
         div_cardText5 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos5.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos5.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos5.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos5.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText5 = div_cardText5 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos5.Text & "</p></div>"
 
         If spread_num_cards = 5 Then GoTo skip_html2
         div_cardText6 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos6.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos6.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos6.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos6.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText6 = div_cardText6 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos6.Text & "</p></div>"
@@ -172,8 +172,8 @@ Module mdl_html
         If spread_num_cards = 6 Then GoTo skip_html2
 
         div_cardText7 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos7.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos7.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos7.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos7.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText7 = div_cardText7 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos7.Text & "</p></div>"
@@ -181,8 +181,8 @@ Module mdl_html
         If spread_num_cards = 7 Then GoTo skip_html2
 
         div_cardText8 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos8.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos8.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos8.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos8.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText8 = div_cardText8 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos8.Text & "</p></div>"
@@ -190,8 +190,8 @@ Module mdl_html
         If spread_num_cards = 8 Then GoTo skip_html2
 
         div_cardText9 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos9.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos9.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos9.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos9.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText9 = div_cardText9 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos9.Text & "</p></div>"
@@ -199,8 +199,8 @@ Module mdl_html
         If spread_num_cards = 9 Then GoTo skip_html2
 
         div_cardText10 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos10.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos10.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos10.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos10.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText10 = div_cardText10 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos10.Text & "</p></div>"
@@ -208,8 +208,8 @@ Module mdl_html
         If spread_num_cards = 10 Then GoTo skip_html2
 
         div_cardText11 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos11.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos11.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos11.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos11.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText11 = div_cardText11 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos11.Text & "</p></div>"
@@ -217,8 +217,8 @@ Module mdl_html
         If spread_num_cards = 11 Then GoTo skip_html2
 
         div_cardText12 = "<div style=" & Chr(34) & _
-        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & CInt(frm_reading.txt_pos12.Top - 10) & "px ;left: " & _
-        Math.Ceiling(frm_reading.txt_pos12.Left / spread_width_one_percent) & "% ; width: " & CInt(html_cardtext_width) & "px; height:18px" & _
+        "font: " & font_size & "px georgia, serif" & " ; color: black ; top: " & (frm_reading.txt_pos12.Top - 10) & "px ;left: " & _
+        Math.Ceiling(frm_reading.txt_pos12.Left / spread_width_one_percent) & "% ; width: " & html_cardtext_width & "px; height:18px" & _
         " ; background-color: #FFFFFF ; layer-background-color: #FFFFFF" & " ; position: absolute ; z-index: 1; visibility: show" & _
         Chr(34) & " > "
         div_cardText12 = div_cardText12 & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & frm_reading.txt_pos12.Text & "</p></div>"
@@ -230,170 +230,170 @@ skip_html2:
         ' file name with no separator added, unlike image_path and saved_readings_path, which get
         ' a slash in this module.
         If pack_array(reading_array(1)).sg_reversed = True Then
-            div_card1 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox1.Top) & "px ; left: " & _
+            div_card1 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox1.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox1.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card1 = div_card1 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(1)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card1 = div_card1 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(1)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card1 = div_card1 & "</div>"
         Else
-            div_card1 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox1.Top) & "px ; left: " & _
+            div_card1 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox1.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox1.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card1 = div_card1 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(1)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card1 = div_card1 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(1)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card1 = div_card1 & "</div>"
         End If
         If spread_num_cards = 1 Then GoTo skip_html3
         If pack_array(reading_array(2)).sg_reversed = True Then
-            div_card2 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox2.Top) & "px ; left: " & _
+            div_card2 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox2.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox2.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card2 = div_card2 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(2)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card2 = div_card2 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(2)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card2 = div_card2 & "</div>"
         Else
-            div_card2 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox2.Top) & "px ; left: " & _
+            div_card2 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox2.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox2.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card2 = div_card2 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(2)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card2 = div_card2 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(2)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card2 = div_card2 & "</div>"
         End If
         If spread_num_cards = 2 Then GoTo skip_html3
         If pack_array(reading_array(3)).sg_reversed = True Then
-            div_card3 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox3.Top) & "px ; left: " & _
+            div_card3 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox3.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox3.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card3 = div_card3 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(3)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card3 = div_card3 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(3)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card3 = div_card3 & "</div>"
         Else
-            div_card3 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox3.Top) & "px ; left: " & _
+            div_card3 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox3.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox3.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card3 = div_card3 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(3)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card3 = div_card3 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(3)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card3 = div_card3 & "</div>"
         End If
         If spread_num_cards = 3 Then GoTo skip_html3
         If pack_array(reading_array(4)).sg_reversed = True Then
-            div_card4 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox4.Top) & "px ; left: " & _
+            div_card4 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox4.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox4.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card4 = div_card4 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(4)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card4 = div_card4 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(4)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card4 = div_card4 & "</div>"
         Else
-            div_card4 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox4.Top) & "px ; left: " & _
+            div_card4 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox4.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox4.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card4 = div_card4 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(4)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card4 = div_card4 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(4)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card4 = div_card4 & "</div>"
         End If
         If spread_num_cards = 4 Then GoTo skip_html3
         If pack_array(reading_array(5)).sg_reversed = True Then
-            div_card5 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox5.Top) & "px ; left: " & _
+            div_card5 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox5.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox5.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card5 = div_card5 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(5)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card5 = div_card5 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(5)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card5 = div_card5 & "</div>"
         Else
-            div_card5 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox5.Top) & "px ; left: " & _
+            div_card5 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox5.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox5.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card5 = div_card5 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(5)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card5 = div_card5 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(5)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card5 = div_card5 & "</div>"
         End If
         If spread_num_cards = 5 Then GoTo skip_html3
         If pack_array(reading_array(6)).sg_reversed = True Then
-            div_card6 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox6.Top) & "px ; left: " & _
+            div_card6 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox6.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox6.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card6 = div_card6 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(6)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card6 = div_card6 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(6)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card6 = div_card6 & "</div>"
         Else
-            div_card6 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox6.Top) & "px ; left: " & _
+            div_card6 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox6.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox6.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card6 = div_card6 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(6)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card6 = div_card6 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(6)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card6 = div_card6 & "</div>"
         End If
         If spread_num_cards = 6 Then GoTo skip_html3
         If pack_array(reading_array(7)).sg_reversed = True Then
-            div_card7 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox7.Top) & "px ; left: " & _
+            div_card7 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox7.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox7.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card7 = div_card7 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(7)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card7 = div_card7 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(7)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card7 = div_card7 & "</div>"
         Else
-            div_card7 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox7.Top) & "px ; left: " & _
+            div_card7 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox7.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox7.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card7 = div_card7 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(7)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card7 = div_card7 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(7)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card7 = div_card7 & "</div>"
         End If
         If spread_num_cards = 7 Then GoTo skip_html3
         If pack_array(reading_array(8)).sg_reversed = True Then
-            div_card8 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox8.Top) & "px ; left: " & _
+            div_card8 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox8.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox8.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card8 = div_card8 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(8)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card8 = div_card8 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(8)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card8 = div_card8 & "</div>"
         Else
-            div_card8 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox8.Top) & "px ; left: " & _
+            div_card8 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox8.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox8.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card8 = div_card8 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(8)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card8 = div_card8 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(8)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card8 = div_card8 & "</div>"
         End If
         If spread_num_cards = 8 Then GoTo skip_html3
         If pack_array(reading_array(9)).sg_reversed = True Then
-            div_card9 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox9.Top) & "px ; left: " & _
+            div_card9 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox9.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox9.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card9 = div_card9 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(9)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card9 = div_card9 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(9)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card9 = div_card9 & "</div>"
         Else
-            div_card9 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox9.Top) & "px ; left: " & _
+            div_card9 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox9.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox9.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card9 = div_card9 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(9)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card9 = div_card9 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(9)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card9 = div_card9 & "</div>"
         End If
         If spread_num_cards = 9 Then GoTo skip_html3
         If pack_array(reading_array(10)).sg_reversed = True Then
-            div_card10 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox10.Top) & "px ; left: " & _
+            div_card10 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox10.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox10.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card10 = div_card10 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(10)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card10 = div_card10 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(10)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card10 = div_card10 & "</div>"
         Else
-            div_card10 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox10.Top) & "px ; left: " & _
+            div_card10 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox10.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox10.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card10 = div_card10 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(10)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card10 = div_card10 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(10)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card10 = div_card10 & "</div>"
         End If
         If spread_num_cards = 10 Then GoTo skip_html3
         If pack_array(reading_array(11)).sg_reversed = True Then
-            div_card11 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox11.Top) & "px ; left: " & _
+            div_card11 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox11.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox11.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card11 = div_card11 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(11)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card11 = div_card11 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(11)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card11 = div_card11 & "</div>"
         Else
-            div_card11 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox11.Top) & "px ; left: " & _
+            div_card11 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox11.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox11.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card11 = div_card11 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(11)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card11 = div_card11 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(11)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card11 = div_card11 & "</div>"
         End If
         If spread_num_cards = 11 Then GoTo skip_html3
         If pack_array(reading_array(12)).sg_reversed = True Then
-            div_card12 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox12.Top) & "px ; left: " & _
+            div_card12 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox12.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox12.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card12 = div_card12 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(12)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card12 = div_card12 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(12)).sg_reversed_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card12 = div_card12 & "</div>"
         Else
-            div_card12 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox12.Top) & "px ; left: " & _
+            div_card12 = "<div style=" & Chr(34) & "top: " & frm_reading.PictureBox12.Top & "px ; left: " & _
                 Math.Ceiling(frm_reading.PictureBox12.Left / spread_width_one_percent) & "% ; position: absolute ; z-index: 1; visibility: show;" & Chr(34) & ">" & vbNewLine
-            div_card12 = div_card12 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(12)).sg_imagefile & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-             " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+            div_card12 = div_card12 & "<img src=" & Chr(34) & "file:///" & deck_path & pack_array(reading_array(12)).sg_imagefile & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+             " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
             div_card12 = div_card12 & "</div>"
         End If
 skip_html3:
@@ -402,85 +402,85 @@ skip_html3:
         ' and one percent further right, which on the 960-wide area is 9.6 px, so the offset is
         ' nearly even both ways. It uses the same Math.Ceiling left as the card, so the sideways
         ' gap is always exactly one percent.
-        div_card_shadow1 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox1.Top + 10) & "px ; left: " & _
+        div_card_shadow1 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox1.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox1.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow1 = div_card_shadow1 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-         " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow1 = div_card_shadow1 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+         " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow1 = div_card_shadow1 & "</div>"
         If spread_num_cards = 1 Then GoTo skip_html4
-        div_card_shadow2 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox2.Top + 10) & "px ; left: " & _
+        div_card_shadow2 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox2.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox2.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow2 = div_card_shadow2 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow2 = div_card_shadow2 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow2 = div_card_shadow2 & "</div>"
         If spread_num_cards = 2 Then GoTo skip_html4
-        div_card_shadow3 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox3.Top + 10) & "px ; left: " & _
+        div_card_shadow3 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox3.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox3.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow3 = div_card_shadow3 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow3 = div_card_shadow3 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow3 = div_card_shadow3 & "</div>"
 
         If spread_num_cards = 3 Then GoTo skip_html4
-        div_card_shadow4 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox4.Top + 10) & "px ; left: " & _
+        div_card_shadow4 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox4.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox4.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow4 = div_card_shadow4 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow4 = div_card_shadow4 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow4 = div_card_shadow4 & "</div>"
 
         If spread_num_cards = 4 Then GoTo skip_html4
-        div_card_shadow5 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox5.Top + 10) & "px ; left: " & _
+        div_card_shadow5 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox5.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox5.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow5 = div_card_shadow5 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow5 = div_card_shadow5 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow5 = div_card_shadow5 & "</div>"
 
         If spread_num_cards = 5 Then GoTo skip_html4
-        div_card_shadow6 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox6.Top + 10) & "px ; left: " & _
+        div_card_shadow6 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox6.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox6.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow6 = div_card_shadow6 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow6 = div_card_shadow6 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow6 = div_card_shadow6 & "</div>"
 
         If spread_num_cards = 6 Then GoTo skip_html4
-        div_card_shadow7 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox7.Top + 10) & "px ; left: " & _
+        div_card_shadow7 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox7.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox7.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow7 = div_card_shadow7 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow7 = div_card_shadow7 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow7 = div_card_shadow7 & "</div>"
 
         If spread_num_cards = 7 Then GoTo skip_html4
-        div_card_shadow8 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox8.Top + 10) & "px ; left: " & _
+        div_card_shadow8 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox8.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox8.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow8 = div_card_shadow8 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow8 = div_card_shadow8 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow8 = div_card_shadow8 & "</div>"
 
         If spread_num_cards = 8 Then GoTo skip_html4
-        div_card_shadow9 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox9.Top + 10) & "px ; left: " & _
+        div_card_shadow9 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox9.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox9.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow9 = div_card_shadow9 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow9 = div_card_shadow9 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow9 = div_card_shadow9 & "</div>"
 
         If spread_num_cards = 9 Then GoTo skip_html4
-        div_card_shadow10 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox10.Top + 10) & "px ; left: " & _
+        div_card_shadow10 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox10.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox10.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow10 = div_card_shadow10 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow10 = div_card_shadow10 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow10 = div_card_shadow10 & "</div>"
 
         If spread_num_cards = 10 Then GoTo skip_html4
-        div_card_shadow11 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox11.Top + 10) & "px ; left: " & _
+        div_card_shadow11 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox11.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox11.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow11 = div_card_shadow11 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-      " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow11 = div_card_shadow11 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+      " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow11 = div_card_shadow11 & "</div>"
 
         If spread_num_cards = 11 Then GoTo skip_html4
-        div_card_shadow12 = "<div style=" & Chr(34) & "top: " & CInt(frm_reading.PictureBox12.Top + 10) & "px ; left: " & _
+        div_card_shadow12 = "<div style=" & Chr(34) & "top: " & (frm_reading.PictureBox12.Top + 10) & "px ; left: " & _
             Math.Ceiling(frm_reading.PictureBox12.Left / spread_width_one_percent) + 1 & "% ; position: absolute ; z-index: 0; visibility: show;" & Chr(34) & ">" & vbNewLine
-        div_card_shadow12 = div_card_shadow12 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & CInt(html_card_width) & Chr(34) & _
-     " height=" & Chr(34) & CInt(html_card_height) & Chr(34) & ">" & vbNewLine
+        div_card_shadow12 = div_card_shadow12 & "<img src=" & Chr(34) & "file:///" & image_path & "/card_shadow.jpg" & Chr(34) & " width=" & Chr(34) & html_card_width & Chr(34) & _
+     " height=" & Chr(34) & html_card_height & Chr(34) & ">" & vbNewLine
         div_card_shadow12 = div_card_shadow12 & "</div>"
 
 skip_html4:
@@ -489,15 +489,15 @@ skip_html4:
         ' Math.Ceiling as for the cards. A spread name at the same form X as a card can therefore
         ' start one percent further left: 31.25 gives 31% here but 32% for a card.
         div_spread_name = "<div style=" & Chr(34) & _
-            "top: " & CInt(frm_reading.txt_spread_name.Top) & "px ; left: " & CInt(frm_reading.txt_spread_name.Left / spread_width_one_percent) & "% ; width: " & _
-            CInt(frm_reading.txt_spread_name.Width / spread_width_one_percent) & "%; height: " & CInt(frm_reading.txt_spread_name.Height) & _
+            "top: " & frm_reading.txt_spread_name.Top & "px ; left: " & CInt(frm_reading.txt_spread_name.Left / spread_width_one_percent) & "% ; width: " & _
+            CInt(frm_reading.txt_spread_name.Width / spread_width_one_percent) & "%; height: " & frm_reading.txt_spread_name.Height & _
             "px ; position: absolute ; z-index: 1; visibility: show" & Chr(34) & " > "
         div_spread_name = div_spread_name & "<p align=" & Chr(34) & "left" & Chr(34) & ">" & "<font face=" & Chr(34) & "Georgia" & Chr(34) & " size=" & Chr(34) & " 2" & Chr(34) & _
             " >" & "<b>" & frm_reading.txt_spread_name.Text & "</b></font><BR></P></div>"
 
         div_spread_description = "<div style=" & Chr(34) & _
-            "top: " & CInt(frm_reading.txt_spread_description.Top) & "px ; left: " & CInt(frm_reading.txt_spread_description.Left / spread_width_one_percent) & "% ; width: " & _
-            CInt(frm_reading.txt_spread_description.Width / spread_width_one_percent) & "%; height: " & CInt(frm_reading.txt_spread_description.Height) & _
+            "top: " & frm_reading.txt_spread_description.Top & "px ; left: " & CInt(frm_reading.txt_spread_description.Left / spread_width_one_percent) & "% ; width: " & _
+            CInt(frm_reading.txt_spread_description.Width / spread_width_one_percent) & "%; height: " & frm_reading.txt_spread_description.Height & _
             "px ; position: absolute ; z-index: 1; visibility: show" & Chr(34) & " > "
 
 
