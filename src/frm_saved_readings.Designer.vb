@@ -23,22 +23,22 @@ Partial Class frm_saved_readings
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_saved_readings))
-        Me.list_saved_spreads = New System.Windows.Forms.ListBox()
+        Me.list_saved_readings = New System.Windows.Forms.ListBox()
         Me.btn_close = New System.Windows.Forms.Button()
         Me.lbl_click = New System.Windows.Forms.Label()
         Me.btn_open_folder = New System.Windows.Forms.Button()
         Me.btn_refresh = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'list_saved_spreads
+        'list_saved_readings
         '
-        Me.list_saved_spreads.FormattingEnabled = True
-        Me.list_saved_spreads.ItemHeight = 14
-        Me.list_saved_spreads.Location = New System.Drawing.Point(3, 26)
-        Me.list_saved_spreads.Name = "list_saved_spreads"
-        Me.list_saved_spreads.ScrollAlwaysVisible = True
-        Me.list_saved_spreads.Size = New System.Drawing.Size(257, 270)
-        Me.list_saved_spreads.TabIndex = 0
+        Me.list_saved_readings.FormattingEnabled = True
+        Me.list_saved_readings.ItemHeight = 14
+        Me.list_saved_readings.Location = New System.Drawing.Point(3, 26)
+        Me.list_saved_readings.Name = "list_saved_readings"
+        Me.list_saved_readings.ScrollAlwaysVisible = True
+        Me.list_saved_readings.Size = New System.Drawing.Size(257, 270)
+        Me.list_saved_readings.TabIndex = 0
         '
         'btn_close
         '
@@ -90,7 +90,7 @@ Partial Class frm_saved_readings
         Me.Controls.Add(Me.btn_open_folder)
         Me.Controls.Add(Me.lbl_click)
         Me.Controls.Add(Me.btn_close)
-        Me.Controls.Add(Me.list_saved_spreads)
+        Me.Controls.Add(Me.list_saved_readings)
         Me.Font = New System.Drawing.Font("Georgia", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -105,7 +105,7 @@ Partial Class frm_saved_readings
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents list_saved_spreads As System.Windows.Forms.ListBox
+    Friend WithEvents list_saved_readings As System.Windows.Forms.ListBox
     Friend WithEvents btn_close As System.Windows.Forms.Button
     Friend WithEvents lbl_click As System.Windows.Forms.Label
     Friend WithEvents btn_open_folder As System.Windows.Forms.Button

@@ -1,10 +1,10 @@
 Public Class frm_saved_readings
 
-    Private Sub list_saved_spreads_DoubleClick(sender As System.Object, e As System.EventArgs) Handles list_saved_spreads.DoubleClick
+    Private Sub list_saved_readings_DoubleClick(sender As System.Object, e As System.EventArgs) Handles list_saved_readings.DoubleClick
 
         ' Opens the page with the default handler for .html files, so the selected item's text
         ' must be the file name without its extension.
-        Process.Start("explorer.exe", saved_readings_path & "/" & list_saved_spreads.Text & ".html")
+        Process.Start("explorer.exe", saved_readings_path & "/" & list_saved_readings.Text & ".html")
 
     End Sub
 

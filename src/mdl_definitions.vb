@@ -128,8 +128,8 @@ Module mdl_definitions
             ' The normal and reversed images share one base name, and the reversed file adds
             ' "reversed" before the extension. Image files for a deck have to be named to this
             ' pattern.
-            pack_array(array_index).sg_imagefile = "maj" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index).sg_reversed_imagefile = "maj" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index).sg_imagefile = "maj" & convert_integer_to_two_digit_string(array_index) & ".jpg"
+            pack_array(array_index).sg_reversed_imagefile = "maj" & convert_integer_to_two_digit_string(array_index) & "reversed.jpg"
             ' The three leading spaces are part of the stored suit text, so any comparison against
             ' sg_suit for these cards has to include them.
             pack_array(array_index).sg_suit = "   Major Arcana"
@@ -142,8 +142,8 @@ Module mdl_definitions
 
             ' The number in the file name is the rank within the suit, not the array index, so
             ' each suit's images restart at 1.
-            pack_array(array_index + cups_offset).sg_imagefile = "cups" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + cups_offset).sg_reversed_imagefile = "cups" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + cups_offset).sg_imagefile = "cups" & convert_integer_to_two_digit_string(array_index) & ".jpg"
+            pack_array(array_index + cups_offset).sg_reversed_imagefile = "cups" & convert_integer_to_two_digit_string(array_index) & "reversed.jpg"
             pack_array(array_index + cups_offset).sg_suit = "Cups"
             ' This element holds only until the [element] section below assigns sg_element for all
             ' 78 cards. After that the deck file's value replaces it, or "error" does when the
@@ -157,8 +157,8 @@ Module mdl_definitions
         ' keys in the deck file.
         For array_index = 1 To 14
 
-            pack_array(array_index + wands_offset).sg_imagefile = "wands" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + wands_offset).sg_reversed_imagefile = "wands" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + wands_offset).sg_imagefile = "wands" & convert_integer_to_two_digit_string(array_index) & ".jpg"
+            pack_array(array_index + wands_offset).sg_reversed_imagefile = "wands" & convert_integer_to_two_digit_string(array_index) & "reversed.jpg"
             pack_array(array_index + wands_offset).sg_suit = "Wands"
             pack_array(array_index + wands_offset).sg_element = "Fire"
 
@@ -168,8 +168,8 @@ Module mdl_definitions
         ' shorter than the suit name stored in sg_suit.
         For array_index = 1 To 14
 
-            pack_array(array_index + pents_offset).sg_imagefile = "pents" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + pents_offset).sg_reversed_imagefile = "pents" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + pents_offset).sg_imagefile = "pents" & convert_integer_to_two_digit_string(array_index) & ".jpg"
+            pack_array(array_index + pents_offset).sg_reversed_imagefile = "pents" & convert_integer_to_two_digit_string(array_index) & "reversed.jpg"
             pack_array(array_index + pents_offset).sg_suit = "Pentacles"
             pack_array(array_index + pents_offset).sg_element = "Earth"
 
@@ -179,8 +179,8 @@ Module mdl_definitions
         ' below.
         For array_index = 1 To 14
 
-            pack_array(array_index + swords_offset).sg_imagefile = "swords" & convert_integer_to_double_string(array_index) & ".jpg"
-            pack_array(array_index + swords_offset).sg_reversed_imagefile = "swords" & convert_integer_to_double_string(array_index) & "reversed.jpg"
+            pack_array(array_index + swords_offset).sg_imagefile = "swords" & convert_integer_to_two_digit_string(array_index) & ".jpg"
+            pack_array(array_index + swords_offset).sg_reversed_imagefile = "swords" & convert_integer_to_two_digit_string(array_index) & "reversed.jpg"
             pack_array(array_index + swords_offset).sg_suit = "Swords"
             pack_array(array_index + swords_offset).sg_element = "Air"
 

@@ -88,18 +88,18 @@ Module mdl_enumeration_functions
 
     Sub enumerate_saved_readings()
 
-        frm_saved_readings.list_saved_spreads.Items.Clear()
+        frm_saved_readings.list_saved_readings.Items.Clear()
 
         Dim dir = New DirectoryInfo(saved_readings_path)
-        Dim all_dirs = dir.GetFiles("*.html")
+        Dim all_files = dir.GetFiles("*.html")
 
-        For Each d In all_dirs
+        For Each file In all_files
             ' Five characters are trimmed to remove ".html".
-            frm_saved_readings.list_saved_spreads.Items.Add(d.Name.Substring(0, Len(d.Name) - 5))
+            frm_saved_readings.list_saved_readings.Items.Add(file.Name.Substring(0, Len(file.Name) - 5))
         Next
 
-        If frm_saved_readings.list_saved_spreads.Items.Count > 0 Then
-            frm_saved_readings.list_saved_spreads.SelectedIndex = 0
+        If frm_saved_readings.list_saved_readings.Items.Count > 0 Then
+            frm_saved_readings.list_saved_readings.SelectedIndex = 0
         End If
 
     End Sub

@@ -11,7 +11,7 @@ Module mdl_reading
     ''' After each pick this holds the number of cards picked, which is also the index of the last
     ''' filled slot. It is not the next free slot. It must be 0 before the first pick of a reading.
     ''' </summary>
-    Public reading_array_ptr As Integer 'pts to next available slot
+    Public reading_array_ptr As Integer
 
     ''' <summary>
     ''' Restores the reversed-cards choice that frm_reading_options saves, to the flag and its check

@@ -1,15 +1,15 @@
 Module mdl_string_functions
 
     ' ================================================================
-    ' Convert integer to double string for minutes or hours
+    ' Convert integer to two-digit string for minutes or hours
     ' format e.g. 1:1 to 01:01
     ' used in visual function with the following format:-
     ' Convert Seconds to Minutes :=>
-    ' strResult = convert_integer_to_double_string(Math.Floor(180 / 60)) & ":" & convert_integer_to_double_string(180 Mod 60)
+    ' strResult = convert_integer_to_two_digit_string(Math.Floor(180 / 60)) & ":" & convert_integer_to_two_digit_string(180 Mod 60)
     ' strResult (Minutes) = 03:00
     ' can also be used for hours Mod 24 and Math.Floor for hours...
     ' ================================================================
-    Public Function convert_integer_to_double_string(ByVal intNum As Long) As String
+    Public Function convert_integer_to_two_digit_string(ByVal intNum As Long) As String
         ' Only single digits are padded: 7 gives "07", while 12 and 123 are returned unchanged.
         If (intNum < 10) Then
             Return "0" & CStr(intNum)

@@ -71,7 +71,7 @@ Public Class ReadingTests
                         Assert.True(IO.File.Exists(saved_readings_path & "/celtic-test.html"))
                         Assert.Contains(pack_array(reading_array(10)).sg_imagefile, IO.File.ReadAllText(saved_readings_path & "/celtic-test.html"))
                         Assert.True(ExplorerOpened(saved_readings_path & "/celtic-test.html"))
-                        Assert.Contains("celtic-test", Forms.frm_saved_readings.list_saved_spreads.Items.Cast(Of String)())
+                        Assert.Contains("celtic-test", Forms.frm_saved_readings.list_saved_readings.Items.Cast(Of String)())
                         Assert.False(reading.Visible)
                         Assert.Equal(sg_reading_mode_off, sg_reading_mode)
                     End Sub)
@@ -89,8 +89,8 @@ Public Class ReadingTests
                         saved.Height += 20
                         Assert.Equal(New Point(150, 90), saved.Location)
                         saved.btn_refresh.PerformClick()
-                        saved.list_saved_spreads.SelectedItem = "kept-reading"
-                        Raise(saved.list_saved_spreads, "OnDoubleClick")
+                        saved.list_saved_readings.SelectedItem = "kept-reading"
+                        Raise(saved.list_saved_readings, "OnDoubleClick")
                         Assert.True(ExplorerOpened(saved_readings_path & "/kept-reading.html"))
                         saved.btn_open_folder.PerformClick()
                         Assert.True(ExplorerOpened(saved_readings_path & "/"))
